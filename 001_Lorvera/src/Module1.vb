@@ -75,8 +75,8 @@ Module Module1
 
     Sub Main()
         run_once_flag = 0
-        My.Forms.frmLorveraDisclaimer.Show()
-        My.Forms.frmLorveraMain.Show()
+        My.Forms.frmLorveraDisclaimer.ShowDialog()
+        Application.Run(My.Forms.frmLorveraMain)
 
     End Sub
 
@@ -102,5 +102,32 @@ Module Module1
         parsed_data = Chr(2) + robocommand + formatted_checksum + Chr(3)
 
     End Sub
+
+    ''' <summary>
+    ''' Builds the LRC byte for a frame body: add the hex byte pairs, negate, and keep the low 8
+    ''' bits. The body must be an even number of hex digits, with no leading ':' and no LRC yet.
+    ''' Example: "010390030002" sums to 153 (0x99), and -153 And 255 = 0x67, which gives
+    ''' ":01039003000267".
+    ''' </summary>
+    Public Function Calculate_LRC(ByVal command As String) As String
+        Dim commandNow As String
+        Dim byteNow As String
+        Dim commandNowTotal As Int16
+        commandNowTotal = 0
+
+        commandNow = command
+
+        For i As Int32 = 1 To Len(commandNow) / 2
+            byteNow = Mid(commandNow, (i * 2) - 1, 2)
+            commandNowTotal = Convert.ToInt32(byteNow, 16) + commandNowTotal
+
+        Next
+        Dim cmd1 As Int16
+        ' The running total is Int16, so a body whose byte sum passes 32767 would overflow before
+        ' the mask. The short frames built here stay far below that.
+        cmd1 = 0 - commandNowTotal
+        cmd1 = cmd1 And 255
+        Return cmd1.ToString("X2")
+    End Function
 
 End Module

@@ -46,6 +46,24 @@ Partial Class frmLorveraMain
 
 
     ''' <summary>
+    ''' Frames a protocol 1 command with parse_data and sends the frame.
+    ''' </summary>
+    Sub parse_n_send(ByVal command As String)
+        parse_data(command)
+        send(parsed_data)
+    End Sub
+
+    ''' <summary>
+    ''' The protocol 2 counterpart of the fixed protocol 1 frame "0v2035200010": velocity &H352 is
+    ''' slider 34 (&H352 / 25), written here as 34 * 60 = &H7F8 to 9904, with acceleration 1.
+    ''' </summary>
+    Sub set_low_vel()
+        Dim low_velocity As String = "011099040003" & "06" & "000007F8" & "0001"
+        send(":" & low_velocity & Calculate_LRC(low_velocity))
+        receive()
+    End Sub
+
+    ''' <summary>
     ''' Sets response to the reply, or to "000000000000" when the reply is bad or missing. On a
     ''' successful read error_count returns to 0, so only consecutive misses add up.
     ''' </summary>

@@ -54,7 +54,7 @@ Partial Friend Class frmLorveraMain
                     parse_data(position_hex)
                     parsed_pullback_position_hex = parsed_data
                     receive()
-                    my_step_segment = 1
+                    step_segment = 1
                     inhibit_flag = False
 
                     COMMANDSTRING = parsed_pullback_position_hex
@@ -117,7 +117,7 @@ Partial Friend Class frmLorveraMain
                     COMMANDSTRING = ":" & position_hex & Calculate_LRC(position_hex)
                     send(COMMANDSTRING)
                     receive()
-                    my_step_segment = 1
+                    step_segment = 1
                     inhibit_flag = False
 
                 End If
@@ -622,7 +622,7 @@ Partial Friend Class frmLorveraMain
         ' Makes a 5-digit numeric password and copies it with the username to the clipboard. The
         ' flag is set last, after both values exist.
         txtControlPassword.Text = RandomString(5, 5)
-        Clipboard.SetText("Username: " & txtControlUsername.Text & "   Password: " & txtControlPassword.Text)
+        My.Computer.Clipboard.SetText("Username: " & txtControlUsername.Text & "   Password: " & txtControlPassword.Text)
         updateSQLRemoteUserandPassword_flag = True
     End Sub
     Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label11.Click
@@ -667,33 +667,6 @@ Partial Friend Class frmLorveraMain
         txtResponse.Text = ":" & COMMANDSTRING & Calculate_LRC(COMMANDSTRING)
 
     End Sub
-    ''' <summary>
-    ''' Builds the LRC byte for a frame body: add the hex byte pairs, negate, and keep the low 8
-    ''' bits. The body must be an even number of hex digits, with no leading ':' and no LRC yet.
-    ''' Example: "010390030002" sums to 153 (0x99), and -153 And 255 = 0x67, which gives
-    ''' ":01039003000267".
-    ''' </summary>
-    Public Function Calculate_LRC(ByVal command As String) As String
-        Dim commandNow As String
-        Dim byteNow As String
-        Dim commandNowTotal As Int16
-        commandNowTotal = 0
-
-        commandNow = command
-
-        For i As Int32 = 1 To Len(commandNow) / 2
-            byteNow = Mid(commandNow, (i * 2) - 1, 2)
-            commandNowTotal = Convert.ToInt32(byteNow, 16) + commandNowTotal
-
-        Next
-        Dim cmd1 As Int16
-        ' The running total is Int16, so a body whose byte sum passes 32767 would overflow before
-        ' the mask. The short frames built here stay far below that.
-        cmd1 = 0 - commandNowTotal
-        cmd1 = cmd1 And 255
-        Return cmd1.ToString("X2")
-    End Function
-
     Private Sub tmrTestingOnly_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTestingOnly.Tick
         Dim testCommand As String
         testCommand = "010390030002"
@@ -705,6 +678,32 @@ Partial Friend Class frmLorveraMain
         Else
             txtResponse.Text = response & "off"
         End If
+    End Sub
+    ''' <summary>
+    ''' STOP: ends the run and its cycle count, sends the retract position and, while connected,
+    ''' hands the device back to the palm timer.
+    ''' </summary>
+    Private Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click, btnStop2.Click
+        Dim connected As Boolean = myComPort IsNot Nothing AndAlso myComPort.IsOpen
+        tmrAutomode.Enabled = False
+        Timer1.Enabled = False
+        If connected Then
+            If comm_type = 1 Then
+                send(parsed_pullback_position_hex)
+            Else
+                Dim final_val As Integer = Math.Max((Pos_Slider1.Value - pullback_pos_slider.Value) * 100, 0)
+                position_hex = "011099000002" & "04" & "0000" & final_val.ToString("X4")
+                send(":" & position_hex & Calculate_LRC(position_hex))
+            End If
+            receive()
+            tmrPalmControl.Enabled = True
+        End If
+        btnStop.Visible = False
+        btnStop2.Enabled = False
+        stopLED.Visible = True
+        playActive.Visible = False
+        btnStart.Enabled = connected
+        btnRun.Enabled = connected
     End Sub
     Private Sub cmdProgramPanel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProgramPanel.Click
         ' The motion is stopped and both polling timers are disabled before hiding, so no serial

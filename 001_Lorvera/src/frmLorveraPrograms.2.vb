@@ -303,6 +303,37 @@ Partial Friend Class frmLorveraPrograms
         cmdCancelDelete.Visible = True
     End Sub
 	
+	''' <summary>
+	''' Marks the step row being played. Every other row gets back the colours kept in the
+	''' *_default_color fields.
+	''' </summary>
+	Private Sub Highlight_Control_Row(ByVal index As Integer)
+		Dim row As Integer
+		For row = 0 To control_array_count
+			Dim marked As Boolean = (row = index)
+			Pos_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Pos_SliderArray_default_color)
+			Max_Stroke_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Max_Stroke_SliderArrayy_default_color)
+			Vel_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Vel_SliderArray_default_color)
+			Accel_SliderArrayl(row).BackColor = If(marked, System.Drawing.Color.Olive, Accel_SliderArrayl_default_color)
+			StepTimeArray(row).BackColor = If(marked, System.Drawing.Color.Olive, StepTimeArray_default_color)
+		Next row
+	End Sub
+
+	''' <summary>
+	''' Gives the step controls back to the user after playback.
+	''' </summary>
+	Private Sub enable_all_controls()
+		Dim row As Integer
+		For row = 0 To control_array_count
+			Pos_SliderArray(row).Enabled = True
+			Max_Stroke_SliderArray(row).Enabled = True
+			Vel_SliderArray(row).Enabled = True
+			Accel_SliderArrayl(row).Enabled = True
+			StepTimeArray(row).Enabled = True
+			StepEnabledArray(row).Enabled = True
+		Next row
+	End Sub
+
 	Private Sub update_sliders_and_labels() Handles Me.Shown
         Dim index As Integer
         ' Any error, such as a value outside a slider's range, is skipped and the loop continues.

@@ -504,5 +504,60 @@ Partial Friend Class TextBoxAutoResizer
 
   End Sub
 
+  ''' <summary>
+  ''' Records the resizer and the host control with what the resize reads of it. The WithEvents
+  ''' fields are set here, so the Handles routines above follow the host and its TextBox.
+  ''' </summary>
+  Friend Sub SetControlAndDependencies(ByVal parent As Brarevia.NetResize.NetResize, ByVal control As Control)
+    Me.m_NetResize = parent
+    Me.HostControl = control
+    Me.m_TextBox = TryCast(control, TextBox)
+    Me.m_IsListBasedControl = TypeOf control Is ComboBox OrElse TypeOf control Is ListBox
+    Me.TrackFontSize(control)
+    Me.TrackControlBounds(parent, control)
+  End Sub
+
+  ''' <summary>
+  ''' Stores left, top, width and height in _originalWidth, _leftMargin, _rightMargin and
+  ''' _initialHeight, the free client area the children are scaled against, a TabControl's item
+  ''' size and padding, a DataGridView's font sizes, and the bounds of each item of a host that
+  ''' has a Shapes collection.
+  ''' </summary>
+  Friend Sub TrackControlBounds(ByVal parent As Brarevia.NetResize.NetResize, ByVal control As Control)
+    Me._originalWidth = control.Left
+    Me._leftMargin = control.Top
+    Me._rightMargin = control.Width
+    Me._initialHeight = control.Height
+    Me._originalLocation = control.Location
+    Me._originalSize = control.Size
+    Me._controlBounds = parent.GetFreeClientArea(control, control.ClientRectangle)
+    If TypeOf control Is TabControl Then
+      With DirectCast(control, TabControl)
+        Me._originalSize = .ItemSize
+        Me._originalLocation = New Point(.Padding.X, .Padding.Y)
+      End With
+    ElseIf TypeOf control Is DataGridView Then
+      With DirectCast(control, DataGridView)
+        Me._scaleY = .DefaultCellStyle.Font.Size
+        Me._scaleX = .ColumnHeadersDefaultCellStyle.Font.Size
+        Me._marginScale = .RowHeadersDefaultCellStyle.Font.Size
+      End With
+    End If
+    Me._isHostResizing = control.GetType().GetProperty(ResourceStrings.GetString(96)) IsNot Nothing
+    If Me._isHostResizing Then
+      Me._bindings = New List(Of ControlBinding)
+      For Each item As Object In CType(CallByName(control, ResourceStrings.GetString(96), CallType.Get), IEnumerable)
+        Dim binding As New ControlBinding
+        binding.Target = item
+        binding._targetObject = item
+        binding._originalWidth = CInt(CallByName(item, ResourceStrings.GetString(240), CallType.Get))
+        binding._leftMargin = CInt(CallByName(item, ResourceStrings.GetString(249), CallType.Get))
+        binding._rightMargin = CInt(CallByName(item, ResourceStrings.GetString(256), CallType.Get))
+        binding._initialHeight = CInt(CallByName(item, ResourceStrings.GetString(267), CallType.Get))
+        Me._bindings.Add(binding)
+      Next
+    End If
+  End Sub
+
 End Class
 End Namespace

@@ -99,6 +99,7 @@ Namespace Brarevia.NetResize
     Private _arrWidthProperties() As ControlPropertyEntry = New ControlPropertyEntry() {}
     Private _bResizeFont As Boolean = True
     Private _enResizeMode As ResizeModeEnum = ResizeModeEnum.rmAdvanced
+    Private _bResizing As Boolean = False
 
     ''' <summary>
     ''' Enumeration constants of resizing method used by the component
@@ -1909,6 +1910,7 @@ Namespace Brarevia.NetResize
               Dim iResultOff As Integer = WindowNative.SendMessage(hWndOff, WM_SETREDRAW, IntPtr.Zero, IntPtr.Zero)
             End If
             If m_ParentForm.Controls IsNot Nothing AndAlso m_ParentForm.Controls.Count > 0 Then
+              _bResizing = True
               ResizeControlBounds(m_ParentForm, _sngScaleRatioY, _sngScaleRatioX, _sngScaleRatio, _rectOrgFormClientAdapted, rectCurrent, False, False)
             End If
           End If
@@ -1931,6 +1933,7 @@ Namespace Brarevia.NetResize
           End If
         End If
       Finally
+        _bResizing = False
         ' The flag is still set here only when an exception left the form suspended. Redraw and
         ' layout are restored before the exception propagates.
         If m_ParentForm IsNot Nothing Then
@@ -2585,6 +2588,18 @@ Namespace Brarevia.NetResize
     Public ReadOnly Property IsDisposed() As Boolean
       Get
         Return _bDisposed
+      End Get
+    End Property
+
+    Friend ReadOnly Property IsTornDown() As Boolean
+      Get
+        Return _bDisposed
+      End Get
+    End Property
+
+    Friend ReadOnly Property IsResizing() As Boolean
+      Get
+        Return _bResizing
       End Get
     End Property
 

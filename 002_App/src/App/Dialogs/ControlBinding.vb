@@ -1,0 +1,14 @@
+Namespace App.Dialogs
+  ''' <summary>
+  ''' One item of a host's Shapes collection, with the left, top, width and height it had when it
+  ''' was recorded (the same field names TextBoxAutoResizer uses for a control).
+  ''' </summary>
+  Friend Class ControlBinding
+    Friend Target As Object
+    Friend _targetObject As Object
+    Friend _originalWidth As Integer
+    Friend _leftMargin As Integer
+    Friend _rightMargin As Integer
+    Friend _initialHeight As Integer
+  End Class
+End Namespace
