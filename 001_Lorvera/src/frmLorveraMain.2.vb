@@ -33,9 +33,9 @@ Partial Class frmLorveraMain
             myComPort.Write(COMMANDSTRING + ControlChars.CrLf)
 
             ' Blocks until the output buffer has drained, so the reply window in receive starts
-            ' after the whole command has gone out. It stops waiting if the port closes.
+            ' after the whole command has gone out. It stops waiting if the port closes or fails.
             Do While (myComPort.BytesToWrite > 0)
-                If myComPort.IsOpen = False Then
+                If myComPort.IsOpen = False Or Err.Number <> 0 Then
                     Exit Do
                 End If
             Loop
@@ -44,6 +44,13 @@ Partial Class frmLorveraMain
 
     End Sub
 
+
+    ''' <summary>
+    ''' True while the serial port is open.
+    ''' </summary>
+    Private Function port_open() As Boolean
+        Return myComPort IsNot Nothing AndAlso myComPort.IsOpen
+    End Function
 
     ''' <summary>
     ''' Frames a protocol 1 command with parse_data and sends the frame.

@@ -12,6 +12,144 @@ Partial Friend Class frmLorveraMain
 
 #End Region
 #Region "Form Events"
+    ''' <summary>
+    ''' The labels from the sliders' starting values, before any slider moves.
+    ''' </summary>
+    Private Sub frmLorveraMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        txtMaxPosition.Text = Format(Max_Pos_Slider.Value / 25.4, "###0.00")
+        txtPosition.Text = Format(Pos_Slider1.Value / 25.4, "###0.00")
+        txtPullbackPosition.Text = Format(pullback_pos_slider.Value / 25.4, "###0.00")
+        txtVelocity.Text = Format(Vel_Slider2.Value / 10, "###0.0")
+        txtAccel.Text = Format(Accel_Slider3.Value / 1, "###0.0")
+        step_segment = 1
+    End Sub
+    ''' <summary>
+    ''' CONNECT: tries each serial port with a protocol 1 status read, then a protocol 2 one, and
+    ''' stays on the first port that answers; the palm timer then holds the retract position.
+    ''' </summary>
+    Private Sub btnConn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConn.Click, cmdConnect.Click
+        tmrAutomode.Enabled = False
+        tmrPalmControl.Enabled = False
+        Timer1.Enabled = False
+        If port_open() Then myComPort.Close()
+        system_initialized = False
+        comm_type = 0
+        parse_data("0n0000000000")
+        status_string_hex = parsed_data
+        For Each portName As String In System.IO.Ports.SerialPort.GetPortNames()
+            myComPort = New System.IO.Ports.SerialPort(portName, 9600)
+            Try
+                myComPort.Open()
+            Catch ex As Exception
+                Continue For
+            End Try
+            error_count = 0
+            send(status_string_hex)
+            receive()
+            If InStr(response, Chr(3)) Then
+                comm_type = 1
+                Exit For
+            End If
+            send(":01039003000267")
+            receive()
+            If InStr(response, ":") Then
+                comm_type = 2
+                Exit For
+            End If
+            If port_open() Then myComPort.Close()
+        Next
+        connectionLED.Visible = comm_type <> 0
+        If comm_type = 0 Then
+            lblConnectionStatus(0).Text = "Lorvera Not Connected"
+            lblConnectionStatus(1).Text = "LORVERA NOT FOUND - STATUS = " & ftid_Status
+            lblConnectionStatus(2).Text = "CHECK POWER AND CABLE"
+            lblConnectionStatus(3).Text = "LORVERA NOT CONNECTED"
+            frmLorveraPrograms.lblConnectionStatus(0).Text = "Lorvera Not Connected"
+            Exit Sub
+        End If
+        txtPortNum.Text = myComPort.PortName
+        lblConnectionStatus(0).Text = "Lorvera Connected"
+        lblConnectionStatus(1).Text = "LORVERA FOUND ON " & myComPort.PortName
+        lblConnectionStatus(2).Text = "PROTOCOL " & comm_type
+        lblConnectionStatus(3).Text = "LORVERA CONNECTED"
+        frmLorveraPrograms.lblConnectionStatus(0).Text = "Lorvera Connected"
+        ' The frames of the speed and depth sliders, in the protocol found.
+        Call Accel_Slider3_Scroll(btnConn, e)
+        Call Vel_Slider2_scroll(btnConn, e)
+        set_depth_frame()
+        system_initialized = True
+        btnRun.Enabled = True
+        btnStart.Enabled = True
+        tmrPalmControl.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' The protocol 1 depth frame that the run sends: the position counts down from 65535, 800 / 12
+    ''' counts to a slider unit.
+    ''' </summary>
+    Private Sub set_depth_frame()
+        position_hex = "0aFFFF" & Hex(65535 - (Pos_Slider1.Value * 800) / 12) & "00"
+        parse_data(position_hex)
+        parsed_position_hex = parsed_data
+    End Sub
+    Private Sub Pos_Slider1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pos_Slider1.Scroll
+        If Pos_Slider1.Value > Max_Pos_Slider.Value Then
+            Pos_Slider1.Value = Max_Pos_Slider.Value
+        End If
+        txtPosition.Text = Format((Pos_Slider1.Value) / 25.4, "###0.00")
+        set_depth_frame()
+        ' Outside Run Mode the thruster moves to the depth; the run takes it on its next stroke.
+        If tmrAutomode.Enabled = False And port_open() Then
+            If comm_type = 1 Then
+                send(parsed_position_hex)
+            Else
+                position_hex = "011099000002" & "04" & "0000" & (Pos_Slider1.Value * 100).ToString("X4")
+                send(":" & position_hex & Calculate_LRC(position_hex))
+            End If
+            receive()
+        End If
+    End Sub
+    ''' <summary>
+    ''' While the depth slider is held, the palm timer leaves the thruster at the depth.
+    ''' </summary>
+    Private Sub Pos_Slider1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pos_Slider1.MouseDown
+        position_slider_mousedown_flag = True
+        If tmrAutomode.Enabled = False Then
+            lblDepthSettingWarning.Text = "Warning! Thruster now moving to depth setting, when released, thruster will move to retracted stroke position"
+        Else
+            lblDepthSettingWarning.Text = "Warning! New depth setting takes effect on the next stroke in Run Mode"
+        End If
+        lblDepthSettingWarning.Visible = True
+    End Sub
+    Private Sub Pos_Slider1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pos_Slider1.MouseUp
+        position_slider_mousedown_flag = False
+        lblDepthSettingWarning.Visible = False
+    End Sub
+    ''' <summary>
+    ''' RUN: the palm timer hands the thruster to the stroke cycle of tmrAutomode from its first
+    ''' step, and Timer1 shows the cycles a minute.
+    ''' </summary>
+    Private Sub btnRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRun.Click, btnStart.Click
+        tmrPalmControl.Enabled = False
+        step_segment = 1
+        cycles_per_min = 0
+        tmrAutomode.Enabled = True
+        Timer1.Enabled = True
+        btnRun.Enabled = False
+        btnStart.Enabled = False
+        btnStop2.Enabled = True
+        btnStop.Visible = True
+        playActive.Visible = True
+        stopLED.Visible = False
+    End Sub
+    ''' <summary>
+    ''' EXIT: stops the motion at the retract position, closes the port and ends the program.
+    ''' </summary>
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Call btnStop_Click(btnExit, e)
+        tmrPalmControl.Enabled = False
+        If port_open() Then myComPort.Close()
+        Me.Close()
+    End Sub
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
         ' Multiplying the per-tick count by 6 gives a per-minute rate only if this timer ticks
         ' every 10 seconds.
@@ -470,6 +608,7 @@ Partial Friend Class frmLorveraMain
             Pos_Slider1.Value = Max_Pos_Slider.Value
         End If
         txtPosition.Text = Format((Pos_Slider1.Value) / 25.4, "###0.00")
+        set_depth_frame()
 
 
     End Sub
@@ -684,7 +823,7 @@ Partial Friend Class frmLorveraMain
     ''' hands the device back to the palm timer.
     ''' </summary>
     Private Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click, btnStop2.Click
-        Dim connected As Boolean = myComPort IsNot Nothing AndAlso myComPort.IsOpen
+        Dim connected As Boolean = port_open()
         tmrAutomode.Enabled = False
         Timer1.Enabled = False
         If connected Then

@@ -1,0 +1,35 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's windows the way the message loop would: runs it for a while, and raises
+''' a control's events through its protected On... methods.
+''' </summary>
+Friend Module Ui
+    Friend Sub Pump(ByVal milliseconds As Integer)
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(1)
+        Loop While watch.ElapsedMilliseconds < milliseconds
+    End Sub
+
+    ''' <summary>Runs the message loop until the condition holds, for ten seconds at most.</summary>
+    Friend Function PumpUntil(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do Until condition()
+            If watch.ElapsedMilliseconds > 10000 Then Return False
+            Pump(5)
+        Loop
+        Return True
+    End Function
+
+    Friend Sub Raise(ByVal source As Object, ByVal onEvent As String, ByVal e As EventArgs)
+        source.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(source, {e})
+    End Sub
+
+    ''' <summary>Moves a slider the way a user does: the value, then its Scroll event.</summary>
+    Friend Sub Slide(ByVal slider As TrackBar, ByVal value As Integer)
+        slider.Value = value
+        Raise(slider, "OnScroll", EventArgs.Empty)
+    End Sub
+End Module
