@@ -130,6 +130,9 @@ Partial Friend Class frmLorveraMain
     ''' </summary>
     Private Sub btnRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRun.Click, btnStart.Click
         tmrPalmControl.Enabled = False
+        ' The speed frame from this window's sliders, which a played program may have replaced.
+        Call Accel_Slider3_Scroll(btnRun, e)
+        Call Vel_Slider2_scroll(btnRun, e)
         step_segment = 1
         cycles_per_min = 0
         tmrAutomode.Enabled = True
@@ -777,6 +780,54 @@ Partial Friend Class frmLorveraMain
         txtRemoteControlActive.Visible = False
         Button2.Enabled = False
         Button1.Enabled = True
+
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        runFlag = True
+        tmrSQLGetData.Enabled = True
+        txtSQLStatus.Text = "Remote Connection Activated"
+        btnSendPWtoSQL.Enabled = True
+        txtRemoteControlActive.Visible = True
+        Button2.Enabled = True
+        Button1.Enabled = False
+        Dim worker As New System.Threading.Thread(AddressOf SQLWorker)
+        worker.IsBackground = True
+        worker.Start(lblIDNumber.Text)
+
+    End Sub
+    ''' <summary>
+    ''' The remote-access worker, on its own thread until Deactivate clears runFlag: every 500 ms
+    ''' it reads this machine's row and hands speed and minutes of use to the window's thread;
+    ''' after Generate Password it writes the username and password to the row. A database that
+    ''' cannot be reached ends it, with the error in txtSQLStatus.
+    ''' </summary>
+    Private Sub SQLWorker(ByVal machineID As Object)
+        Try
+            Using conn As New MySqlConnector.MySqlConnection(myConnectionString)
+                conn.Open()
+                Dim read As New MySqlConnector.MySqlCommand("SELECT speed, inuse_minutes FROM remote_access WHERE machine_id = @id", conn)
+                read.Parameters.AddWithValue("@id", machineID)
+                Do While runFlag
+                    Using reader As MySqlConnector.MySqlDataReader = read.ExecuteReader()
+                        If reader.Read() Then
+                            Invoke(New SetTextCallback(AddressOf SetText), reader("speed").ToString())
+                            Invoke(New SetTextCallback(AddressOf SetText_inuse_minutes), reader("inuse_minutes").ToString())
+                        End If
+                    End Using
+                    If updateSQLRemoteUserandPassword_flag Then
+                        updateSQLRemoteUserandPassword_flag = False
+                        Dim write As New MySqlConnector.MySqlCommand("UPDATE remote_access SET username = @username, password = @password WHERE machine_id = @id", conn)
+                        write.Parameters.AddWithValue("@username", Invoke(New Func(Of String)(Function() txtControlUsername.Text)))
+                        write.Parameters.AddWithValue("@password", Invoke(New Func(Of String)(Function() txtControlPassword.Text)))
+                        write.Parameters.AddWithValue("@id", machineID)
+                        write.ExecuteNonQuery()
+                    End If
+                    Sleep(500)
+                Loop
+            End Using
+        Catch ex As Exception
+            Invoke(New SetTextCallback(Sub(text) txtSQLStatus.Text = text), ex.Message)
+        End Try
 
     End Sub
     Private Sub SetText(ByVal [text] As String)

@@ -156,7 +156,10 @@ Partial Friend Class frmLorveraMain
 	''' for it must not touch controls without Invoke.
 	''' </summary>
 	Private myComPort As System.IO.Ports.SerialPort
-	Private myConnectionString As String
+	''' <summary>
+	''' The remote-access database, from the "Lorvera" connection string in the program's config.
+	''' </summary>
+	Private myConnectionString As String = System.Configuration.ConfigurationManager.ConnectionStrings("Lorvera").ConnectionString
 	''' <summary>
 	''' Both flags start at 0, so they compare equal until one of them is first assigned.
 	''' </summary>

@@ -33,8 +33,12 @@ Partial Friend Class frmLorveraPrograms
         ' In manual mode a fixed "0v" command is sent. In auto mode the step's own velocity string
         ' is sent and the step timing restarts.
         If (tmrAutoMode.Enabled = False) Then
-            frmLorveraMain.parse_n_send("0v2035200010")
-            frmLorveraMain.receive()
+            If comm_type = 1 Then
+                frmLorveraMain.parse_n_send("0v2035200010")
+                frmLorveraMain.receive()
+            Else
+                frmLorveraMain.set_low_vel()
+            End If
         Else
             COMMANDSTRING = velocity_accel_array(array_index)
             frmLorveraMain.send(COMMANDSTRING)
@@ -58,7 +62,13 @@ Partial Friend Class frmLorveraPrograms
         cmdPause.Text = "Pause"
         connectionLED.Visible = 0
 
-        frmLorveraMain.parse_n_send("0aFFFFFFFF00")
+        ' Full retract: position 0, which protocol 1 counts as 65535.
+        If comm_type = 1 Then
+            frmLorveraMain.parse_n_send("0aFFFFFFFF00")
+        Else
+            position_hex = "011099000002040000" & "0000"
+            frmLorveraMain.send(":" & position_hex & Calculate_LRC(position_hex))
+        End If
         frmLorveraMain.receive()
 
         Timermanual.Enabled = True
@@ -334,7 +344,7 @@ Partial Friend Class frmLorveraPrograms
 		Next row
 	End Sub
 
-	Private Sub update_sliders_and_labels() Handles Me.Shown
+	Private Sub update_sliders_and_labels() Handles Me.Shown, Max_Pos_Slider.Scroll
         Dim index As Integer
         ' Any error, such as a value outside a slider's range, is skipped and the loop continues.
         On Error Resume Next
@@ -354,4 +364,291 @@ Partial Friend Class frmLorveraPrograms
         tmrAutoMode.Enabled = False
 
     End Sub
+
+	''' <summary>
+	''' Gathers the _..._0 to _..._15 controls of the step rows into the step arrays, has their
+	''' sliders update the labels, and keeps the colours Highlight_Control_Row gives back.
+	''' </summary>
+	Private Sub load_control_arrays()
+		Dim index As Integer
+		For index = 0 To control_array_count
+			lblSequenceArray(index) = Controls("_lblSequence_" & index)
+			StepEnabledArray(index) = Controls("_chkStepEnabled_" & index)
+			StepTimeArray(index) = Controls("_txtSteptime_" & index)
+			Pos_SliderArray(index) = Controls("_Pos_Slider1_" & index)
+			Max_Stroke_SliderArray(index) = Controls("_Max_Stroke_Slider_" & index)
+			Vel_SliderArray(index) = Controls("_Vel_Slider2_" & index)
+			Accel_SliderArrayl(index) = Controls("_Accel_Slider3_" & index)
+			PositionLabelArray(index) = Controls("_txtPosition_" & index)
+			MaxStrokeLabelArray(index) = Controls("_txtMaxStroke_" & index)
+			VelocityLabelArray(index) = Controls("_txtVelocity_" & index)
+			SmoothnessLabelArray(index) = Controls("_txtAccel_" & index)
+			AddHandler Pos_SliderArray(index).Scroll, AddressOf update_sliders_and_labels
+			AddHandler Max_Stroke_SliderArray(index).Scroll, AddressOf update_sliders_and_labels
+			AddHandler Vel_SliderArray(index).Scroll, AddressOf update_sliders_and_labels
+			AddHandler Accel_SliderArrayl(index).Scroll, AddressOf update_sliders_and_labels
+		Next index
+		Pos_SliderArray_default_color = _Pos_Slider1_0.BackColor
+		Max_Stroke_SliderArrayy_default_color = _Max_Stroke_Slider_0.BackColor
+		Vel_SliderArray_default_color = _Vel_Slider2_0.BackColor
+		Accel_SliderArrayl_default_color = _Accel_Slider3_0.BackColor
+		StepTimeArray_default_color = _txtSteptime_0.BackColor
+	End Sub
+
+	''' <summary>
+	''' Shown comes only the first time, so a window opened again from the main window takes the
+	''' thruster back here.
+	''' </summary>
+	Private Sub frmLorveraPrograms_VisibleChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.VisibleChanged
+		If Visible Then Call update_sliders_and_labels()
+	End Sub
+
+	Private Sub cmdSaveFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSaveFile.Click
+		frmSaveFile.Visible = True
+		txtProgramName.Focus()
+	End Sub
+
+	''' <summary>
+	''' Saves under the typed name; a program of that name is only replaced through
+	''' frameOverwriteFile (Command8).
+	''' </summary>
+	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
+		If System.IO.File.Exists(File1.Path & "\" & txtProgramName.Text & ".ss2") Then
+			frameOverwriteFile.Visible = True
+		Else
+			Call Command8_Click(Command3, eventArgs)
+		End If
+	End Sub
+
+	Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click, Command10.Click
+		frmSaveFile.Visible = False
+		frameOverwriteFile.Visible = False
+	End Sub
+
+	Private Sub cmdOpenFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOpenFile.Click
+		File1.Refresh()
+		File1.Visible = True
+		cmdCancelOpen.Visible = True
+	End Sub
+
+	Private Sub cmdCancelOpen_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancelOpen.Click
+		File1.Visible = False
+		cmdCancelOpen.Visible = False
+	End Sub
+
+	Private Sub cmdDeleteFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdDeleteFile.Click
+		File2.Refresh()
+		File2.Visible = True
+		cmdCancelDelete.Visible = True
+	End Sub
+
+	Private Sub cmdConfirmDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdConfirmDelete.Click
+		System.IO.File.Delete(File2.Path & "\" & File2.FileName)
+		File1.Refresh()
+		File2.Refresh()
+		Call cmdCancelDelete_Click(cmdConfirmDelete, eventArgs)
+	End Sub
+
+	Private Sub cmdCancelDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancelDelete.Click, cmdCancelDeleteFIle.Click
+		frameConfirmDelete.Visible = False
+		File2.Visible = False
+		cmdCancelDelete.Visible = False
+	End Sub
+
+	''' <summary>
+	''' The mirror of Stop: playback from the first enabled step, with its velocity sent, while
+	''' the step controls and file buttons wait. With no step enabled there is nothing to play.
+	''' </summary>
+	Private Sub cmdPlay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPlay.Click
+		Dim row As Integer
+		array_index = 0
+		While StepEnabledArray(array_index).CheckState = System.Windows.Forms.CheckState.Unchecked
+			If array_index = control_array_count Then Exit Sub
+			array_index = array_index + 1
+		End While
+		Call load_motion_arrays()
+		For row = 0 To control_array_count
+			Pos_SliderArray(row).Enabled = False
+			Max_Stroke_SliderArray(row).Enabled = False
+			Vel_SliderArray(row).Enabled = False
+			Accel_SliderArrayl(row).Enabled = False
+			StepTimeArray(row).Enabled = False
+			StepEnabledArray(row).Enabled = False
+		Next row
+		cmdStop.Enabled = 1
+		cmdPlay.Enabled = 0
+		cmdClose.Enabled = 0
+		cmdOpenFile.Enabled = 0
+		cmdSaveFile.Enabled = 0
+		cmdDeleteFile.Enabled = 0
+		Timermanual.Enabled = False
+		Max_Pos_Slider.Enabled = False
+		paused = 0
+		connectionLED.Visible = 1
+
+		Highlight_Control_Row(array_index)
+		txtStepDisplay.Text = CStr(array_index + 1)
+		lblStep.Text = CStr(array_index + 1)
+		step_segment = 1
+		COMMANDSTRING = velocity_accel_array(array_index)
+		frmLorveraMain.send(COMMANDSTRING)
+		frmLorveraMain.receive()
+		steptime_start = Timer
+		tmrAutoMode.Enabled = True
+	End Sub
+
+	''' <summary>
+	''' Pause keeps the seconds the step has run in pausedtime, Resume starts the step's time
+	''' again from there.
+	''' </summary>
+	Private Sub cmdPause_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPause.Click
+		If paused = 0 And tmrAutoMode.Enabled = True Then
+			tmrAutoMode.Enabled = False
+			paused = 1
+			pausedtime = Timer - steptime_start
+			cmdPause.Text = "Resume"
+		ElseIf paused = 1 Then
+			paused = 0
+			steptime_start = Timer - pausedtime
+			tmrAutoMode.Enabled = True
+			cmdPause.Text = "Pause"
+		End If
+	End Sub
+
+	''' <summary>
+	''' The run of the main window (TimerAutomode_Tick) for the current step: segment 1 sends its
+	''' retract position, 2 waits for the move to complete, 3 sends its depth, 4 waits again. Once
+	''' the step's time is up, playback goes on to the next enabled step as Next does. The palm
+	''' switch inhibits and resumes it.
+	''' </summary>
+	Private Sub tmrAutoMode_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrAutoMode.Tick
+		On Error Resume Next
+		If program_inhibit_flag = False Then
+			If Timer - steptime_start >= steptime_array(array_index) Then
+				Call Command5_Click(cmdNext, eventArgs)
+				lblStep.Text = CStr(array_index + 1)
+			End If
+			lblTime.Text = CStr(CInt(steptime_start + steptime_array(array_index) - Timer))
+
+			If step_segment = 1 Then
+				COMMANDSTRING = parsed_pullback_position_array(array_index)
+				frmLorveraMain.send(COMMANDSTRING)
+				frmLorveraMain.receive()
+				step_segment = 2
+			End If
+			If step_segment = 2 Then
+				If move_complete() Then step_segment = 3
+			End If
+			If step_segment = 3 Then
+				COMMANDSTRING = position_array(array_index)
+				frmLorveraMain.send(COMMANDSTRING)
+				frmLorveraMain.receive()
+				step_segment = 4
+			End If
+			If step_segment = 4 Then
+				If move_complete() Then step_segment = 1
+			End If
+		End If
+		' Protocol 2 asks for the switch. Protocol 1 has it in every reply, and asks while
+		' playback is inhibited, as nothing else is sent then.
+		If comm_type = 2 Then
+			frmLorveraMain.send(":01039003000267")
+			frmLorveraMain.receive()
+		ElseIf program_inhibit_flag = True Then
+			frmLorveraMain.send(status_string_hex)
+			frmLorveraMain.receive()
+		End If
+		Call read_palm_switch()
+	End Sub
+
+	''' <summary>
+	''' Reads the thruster's status: "F" in character 11 (protocol 1), or "8" or "9" in character
+	''' 11 of the 9005 read (protocol 2), once the move is complete.
+	''' </summary>
+	Private Function move_complete() As Boolean
+		If comm_type = 1 Then
+			frmLorveraMain.send(status_string_hex)
+			frmLorveraMain.receive()
+			Return Mid(response, 11, 1) = "F"
+		End If
+		frmLorveraMain.send(":01039005000265")
+		frmLorveraMain.receive()
+		Return Mid(response, 11, 1) = "8" Or Mid(response, 11, 1) = "9"
+	End Function
+
+	''' <summary>
+	''' The palm switch in the last reply: character 10 in protocol 1, 11 in protocol 2. Held on
+	''' two ticks in a row, it flips the inhibit against lblProgramInhibitActive, which follows on
+	''' release, so each press toggles once. During playback the inhibit sends the step's retract
+	''' position.
+	''' </summary>
+	Private Sub read_palm_switch()
+		If Len(response) > 10 Then
+			If Mid(response, If(comm_type = 1, 10, 11), 1) = "1" Then
+				program_debounce = program_debounce + 1
+				If program_debounce > 1 Then
+					If lblProgramInhibitActive.Visible = True Then
+						program_inhibit_flag = False
+					Else
+						program_inhibit_flag = True
+						If tmrAutoMode.Enabled = True Then
+							If comm_type = 2 Then
+								frmLorveraMain.send(":0105042CFF00CB")
+								frmLorveraMain.receive()
+							End If
+							COMMANDSTRING = parsed_pullback_position_array(array_index)
+							frmLorveraMain.send(COMMANDSTRING)
+							frmLorveraMain.receive()
+							step_segment = 2
+						End If
+					End If
+				End If
+			Else
+				program_debounce = 0
+				lblProgramInhibitActive.Visible = program_inhibit_flag
+			End If
+		End If
+	End Sub
+
+	''' <summary>
+	''' While nothing plays, holds the thruster at the selected step's retract position and reads
+	''' the palm switch, as the main window's palm timer (Timer4_Tick) does with its sliders.
+	''' </summary>
+	Private Sub Timermanual_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timermanual.Tick
+		Dim final_val As Integer
+		On Error Resume Next
+		If system_initialized = True Then
+			final_val = Pos_SliderArray(array_index).Value - Max_Stroke_SliderArray(array_index).Value
+			If final_val < 0 Then final_val = 0
+			If comm_type = 1 Then
+				raw = 65535 - (final_val * 800) / 12
+				frmLorveraMain.parse_n_send("0aFFFF" & Hex(raw) & "00")
+			Else
+				position_hex = "011099000002040000" & (final_val * 100).ToString("X4")
+				frmLorveraMain.send(":" & position_hex & Calculate_LRC(position_hex))
+			End If
+			frmLorveraMain.receive()
+			step_segment = 1
+			program_inhibit_flag = False
+			If comm_type = 1 Then
+				frmLorveraMain.parse_n_send("0n0000000000")
+			Else
+				frmLorveraMain.send(":01039003000267")
+			End If
+			frmLorveraMain.receive()
+			Call read_palm_switch()
+		End If
+	End Sub
+
+	''' <summary>
+	''' Ends playback, hides this window and gives the thruster back to the main window's palm
+	''' timer when connected.
+	''' </summary>
+	Private Sub cmdClose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClose.Click
+		tmrAutoMode.Enabled = False
+		Timermanual.Enabled = False
+		Me.Hide()
+		frmLorveraMain.Show()
+		frmLorveraMain.tmrPalmControl.Enabled = system_initialized
+	End Sub
 End Class

@@ -19,6 +19,7 @@ Partial Friend Class frmLorveraPrograms
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
         InitializeComponent()
+        load_control_arrays()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)

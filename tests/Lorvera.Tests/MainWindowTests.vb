@@ -29,10 +29,11 @@ Public Class MainWindowTests
         Next
     End Sub
 
-    ''' <summary>Starts the stand-in and presses CONNECT.</summary>
+    ''' <summary>Starts the stand-in, presses CONNECT and lets the palm timer take the thruster.</summary>
     Friend Sub Connect(ByVal protocol As Integer)
         device = New Thruster(7, protocol)
         main.btnConn.PerformClick()
+        Pump(300)
     End Sub
 
     <Fact>
@@ -52,5 +53,86 @@ Public Class MainWindowTests
         Assert.Equal("Lorvera Connected", Program.frmLorveraPrograms.lblConnectionStatus(0).Text)
         Assert.True(main.connectionLED.Visible)
         Assert.True(main.btnRun.Enabled)
+    End Sub
+    <Theory, InlineData(1), InlineData(2)>
+    Public Sub DepthAndMaxStrokeMoveTheThrusterByHand(ByVal protocol As Integer)
+        Connect(protocol)
+        ' The palm timer holds the retract position: Depth 100 less Max Stroke 10.
+        Assert.True(PumpUntil(Function() device.Targets().LastOrDefault() = 90))
+        Slide(main.Max_Pos_Slider, 203)
+        Raise(main.Pos_Slider1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Slide(main.Pos_Slider1, 150)
+        Assert.True(main.lblDepthSettingWarning.Visible)
+        Pump(300)
+        Assert.Equal(150, device.Targets().Last(), 1)
+        Raise(main.Pos_Slider1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.False(main.lblDepthSettingWarning.Visible)
+        Slide(main.pullback_pos_slider, 50)
+        Assert.Equal("1.97", main.txtPullbackPosition.Text)
+        Assert.True(PumpUntil(Function() Math.Abs(device.Targets().Last() - 100) < 0.1 AndAlso device.Position = device.Targets().Last()))
+    End Sub
+
+    <Theory, InlineData(1, 375), InlineData(2, 600)>
+    Public Sub RunCyclesBetweenRetractAndDepthAndStopEndsAtTheRetract(ByVal protocol As Integer, ByVal unitsASecond As Double)
+        Connect(protocol)
+        Slide(main.Vel_Slider2, 1000)
+        Dim ranFrom As Integer = device.Targets().Count
+        main.btnRun.PerformClick()
+        Assert.True(PumpUntil(Function() device.Targets().Count >= ranFrom + 4))
+        Assert.Equal(unitsASecond, device.Speed, 0)
+        Assert.Equal({90.0, 100.0, 90.0, 100.0}, device.Targets().Skip(ranFrom).Take(4).Select(Function(target) Math.Round(target)))
+        Raise(main.Timer1, "OnTick", EventArgs.Empty)
+        If protocol = 1 Then Assert.NotEqual("0", main.txtCycles_per_min.Text)
+        main.btnStop2.PerformClick()
+        Assert.True(main.btnRun.Enabled)
+        Assert.True(PumpUntil(Function() Math.Abs(device.Position - 90) < 0.1))
+        Dim stoppedAt As Integer = device.Targets().Count
+        Pump(300)
+        Assert.True(device.Targets().Skip(stoppedAt).All(Function(target) Math.Abs(target - 90) < 0.1))
+    End Sub
+
+    <Theory, InlineData(1), InlineData(2)>
+    Public Sub APalmPressInhibitsTheRunAndASecondPressResumesIt(ByVal protocol As Integer)
+        Connect(protocol)
+        Slide(main.Vel_Slider2, 1000)
+        main.btnRun.PerformClick()
+        Assert.True(PumpUntil(Function() device.Targets().Count >= 4))
+        Press()
+        Assert.True(PumpUntil(Function() main.lblInhibitActive.Visible))
+        Assert.True(PumpUntil(Function() Math.Abs(device.Position - 90) < 0.1))
+        Dim inhibitedAt As Integer = device.Targets().Count
+        Pump(500)
+        Assert.True(device.Targets().Skip(inhibitedAt).All(Function(target) Math.Abs(target - 90) < 0.1))
+        Press()
+        Assert.True(PumpUntil(Function() Not main.lblInhibitActive.Visible))
+        Assert.True(PumpUntil(Function() device.Targets().Skip(inhibitedAt).Any(Function(target) Math.Abs(target - 100) < 0.1)))
+    End Sub
+
+    ''' <summary>Holds the palm switch long enough for two reads, then lets go.</summary>
+    Private Sub Press()
+        device.PalmPressed = True
+        Pump(400)
+        device.PalmPressed = False
+    End Sub
+
+    <Fact>
+    Public Sub ExitStopsAtTheRetractAndClosesTheWindow()
+        Connect(1)
+        Slide(main.Max_Pos_Slider, 203)
+        Slide(main.Pos_Slider1, 150)
+        Pump(300)
+        main.btnExit.PerformClick()
+        Assert.True(main.IsDisposed)
+        Assert.Equal(140, device.Targets().Last(), 1)
+    End Sub
+
+    <Fact>
+    Public Sub ALostThrusterDisconnectsTheWindow()
+        Connect(1)
+        device.Dispose()
+        device = Nothing
+        Assert.True(PumpUntil(Function() Not main.connectionLED.Visible))
+        Assert.Equal("Lorvera Not Connected", main.lblConnectionStatus(0).Text)
+        Assert.False(main.btnRun.Enabled)
     End Sub
 End Class

@@ -36,13 +36,6 @@ Public Class NetResizeTests
         End Sub
     End Class
 
-    Private Shared Sub Pump()
-        For i As Integer = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Next
-    End Sub
-
     Private Shared Sub CloseNotices()
         For Each notice As Form In Application.OpenForms.OfType(Of AboutBox)().ToList()
             notice.Close()
@@ -77,14 +70,14 @@ Public Class NetResizeTests
         Dim formName As String = "LayoutHost" & Guid.NewGuid().ToString("N")
         Using first As New HostForm(formName, True)
             first.Show()
-            Pump()
+            Pump(100)
             first.Bounds = New Rectangle(50, 60, 320, 220)
             first.Resizer.FontScalePercent = 40
             first.Close()
         End Using
         Using second As New HostForm(formName, True)
             second.Show()
-            Pump()
+            Pump(100)
             Assert.Equal(New Rectangle(50, 60, 320, 220), second.Bounds)
             Assert.Equal(40, second.Resizer.FontScalePercent)
             second.Close()
@@ -98,7 +91,7 @@ Public Class NetResizeTests
         CloseNotices()
         Using host As New HostForm("NoticeHost", False)
             host.Show()
-            Pump()
+            Pump(100)
             Assert.Single(Application.OpenForms.OfType(Of AboutBox)())
             host.Close()
         End Using

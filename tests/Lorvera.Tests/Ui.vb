@@ -5,12 +5,16 @@ Imports System.Reflection
 ''' a control's events through its protected On... methods.
 ''' </summary>
 Friend Module Ui
+    ''' <summary>
+    ''' A message loop of its own: under Mono, DoEvents does not return while a 1 ms timer that
+    ''' takes longer than that to tick is always due.
+    ''' </summary>
     Friend Sub Pump(ByVal milliseconds As Integer)
-        Dim watch As Stopwatch = Stopwatch.StartNew()
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(1)
-        Loop While watch.ElapsedMilliseconds < milliseconds
+        Using context As New ApplicationContext, stopper As New Timer With {.Interval = milliseconds}
+            AddHandler stopper.Tick, Sub() context.ExitThread()
+            stopper.Start()
+            Application.Run(context)
+        End Using
     End Sub
 
     ''' <summary>Runs the message loop until the condition holds, for ten seconds at most.</summary>
