@@ -18,15 +18,8 @@ Public Class MainWindowTests
         Pump(50)
     End Sub
 
-    ''' <summary>EXIT first, so that the window lets go of the line before the device goes.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not main.IsDisposed Then main.btnExit.PerformClick()
-        If device IsNot Nothing Then device.Dispose()
-        Program.frmLorveraMain = Nothing
-        Program.frmLorveraPrograms = Nothing
-        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            open.Close()
-        Next
+        EndProgram(main, device)
     End Sub
 
     ''' <summary>Starts the stand-in, presses CONNECT and lets the palm timer take the thruster.</summary>

@@ -25,16 +25,9 @@ Public Class ProgramsWindowTests
         Pump(50)
     End Sub
 
-    ''' <summary>Close and EXIT first, so that the window lets go of the line before the device goes.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         If programs IsNot Nothing Then Raise(programs.cmdClose, "OnClick", EventArgs.Empty)
-        If Not main.IsDisposed Then main.btnExit.PerformClick()
-        If device IsNot Nothing Then device.Dispose()
-        Program.frmLorveraMain = Nothing
-        Program.frmLorveraPrograms = Nothing
-        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            open.Close()
-        Next
+        EndProgram(main, device)
         Directory.Delete(folder, True)
     End Sub
 

@@ -31,6 +31,20 @@ Friend Module Ui
         source.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(source, {e})
     End Sub
 
+    ''' <summary>
+    ''' EXIT before the device goes, so that the window lets go of the line first; then the
+    ''' program's windows are dropped.
+    ''' </summary>
+    Friend Sub EndProgram(ByVal main As Lorvera.frmLorveraMain, ByVal device As Thruster)
+        If Not main.IsDisposed Then main.btnExit.PerformClick()
+        If device IsNot Nothing Then device.Dispose()
+        Global.Lorvera.My.MyProject.Forms.frmLorveraMain = Nothing
+        Global.Lorvera.My.MyProject.Forms.frmLorveraPrograms = Nothing
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            open.Close()
+        Next
+    End Sub
+
     ''' <summary>Moves a slider the way a user does: the value, then its Scroll event.</summary>
     Friend Sub Slide(ByVal slider As TrackBar, ByVal value As Integer)
         slider.Value = value
