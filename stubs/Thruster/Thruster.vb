@@ -35,6 +35,7 @@ Public Class Thruster
         Me.protocol = protocol
         portLink = "/dev/ttyUSB" & portNumber
         deviceLink = Path.Combine(Path.GetTempPath(), "lorvera-thruster-" & portNumber)
+        RemoveLinks()
         socat = Process.Start(New ProcessStartInfo("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={1}", portLink, deviceLink)) With {.UseShellExecute = False})
         Dim waited As Integer = 0
         Do Until File.Exists(portLink) AndAlso File.Exists(deviceLink)
@@ -207,6 +208,11 @@ Public Class Thruster
         If Not socat.HasExited Then socat.Kill()
         socat.WaitForExit()
         line.Dispose()
+        RemoveLinks()
+    End Sub
+
+    ''' <summary>Links left by a stand-in that did not end cleanly would take the new pair's place.</summary>
+    Private Sub RemoveLinks()
         For Each link As String In {portLink, deviceLink}
             If File.Exists(link) Then File.Delete(link)
         Next
