@@ -97,4 +97,53 @@ Public Class NetResizeTests
         End Using
         CloseNotices()
     End Sub
+    <Fact>
+    Public Sub CtrlShiftZOpensTheFontScaleDialogThatSetsThePercent()
+        Using host As New HostForm("DialogHost", False), user As New Timer With {.Interval = 300}
+            host.Show()
+            host.ClientSize = New Size(400, 200)
+            AddHandler user.Tick, Sub()
+                                      For Each dialog As FontSizeDialog In Application.OpenForms.OfType(Of FontSizeDialog)().ToList()
+                                          dialog.DownButton.PerformClick()
+                                          dialog.DownButton.PerformClick()
+                                          dialog.CloseButton.PerformClick()
+                                      Next
+                                  End Sub
+            user.Start()
+            Raise(host, "OnKeyDown", New KeyEventArgs(Keys.Z Or Keys.Shift Or Keys.Control))
+            Assert.Equal(98, host.Resizer.FontScalePercent)
+            host.Close()
+        End Using
+        CloseNotices()
+    End Sub
+
+    <Fact>
+    Public Sub FormHelpersCenterRestoreFadeShowAndPaintTheForm()
+        Using host As New HostForm("HelperHost", False)
+            NetResize.ShowForm(host)
+            Pump(100)
+            Dim original As Rectangle = host.Bounds
+            host.Resizer.FormCenter()
+            Dim area As Rectangle = Screen.PrimaryScreen.WorkingArea
+            Assert.Equal(New Point((area.Width - host.Width) \ 2, (area.Height - host.Height) \ 2), host.Location)
+            host.Bounds = New Rectangle(5, 5, 500, 300)
+            host.Resizer.FormRestore()
+            Assert.Equal(original, host.Bounds)
+            host.Resizer.FormFadeOut()
+            Assert.False(host.Visible)
+            host.Resizer.FormFadeIn()
+            Assert.True(host.Visible)
+            Assert.Equal(1.0, host.Opacity)
+            host.Resizer.GradientStartColor = Color.Red
+            host.Resizer.GradientEndColor = Color.Blue
+            host.Resizer.GradientEnabled = True
+            Using picture As New Bitmap(host.ClientSize.Width, host.ClientSize.Height)
+                host.DrawToBitmap(picture, New Rectangle(Point.Empty, host.ClientSize))
+                Assert.True(picture.GetPixel(150, 2).R > picture.GetPixel(150, 2).B)
+                Assert.True(picture.GetPixel(150, 97).B > picture.GetPixel(150, 97).R)
+            End Using
+            host.Close()
+        End Using
+        CloseNotices()
+    End Sub
 End Class
