@@ -100,10 +100,13 @@ Public Class NetResizeTests
     <Fact>
     Public Sub CtrlShiftZOpensTheFontScaleDialogThatSetsThePercent()
         Using host As New HostForm("DialogHost", False), user As New Timer With {.Interval = 300}
+            ' No scale restored from an earlier run.
+            host.Resizer.FontScaleSaveRestore = False
             host.Show()
             host.ClientSize = New Size(400, 200)
             AddHandler user.Tick, Sub()
                                       For Each dialog As FontSizeDialog In Application.OpenForms.OfType(Of FontSizeDialog)().ToList()
+                                          user.Stop()
                                           dialog.DownButton.PerformClick()
                                           dialog.DownButton.PerformClick()
                                           dialog.CloseButton.PerformClick()
