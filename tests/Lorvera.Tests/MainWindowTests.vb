@@ -90,22 +90,15 @@ Public Class MainWindowTests
         Slide(main.Vel_Slider2, 1000)
         main.btnRun.PerformClick()
         Assert.True(PumpUntil(Function() device.Targets().Count >= 4))
-        Press()
+        Press(device)
         Assert.True(PumpUntil(Function() main.lblInhibitActive.Visible))
         Assert.True(PumpUntil(Function() Math.Abs(device.Position - 90) < 0.1))
         Dim inhibitedAt As Integer = device.Targets().Count
         Pump(500)
         Assert.True(device.Targets().Skip(inhibitedAt).All(Function(target) Math.Abs(target - 90) < 0.1))
-        Press()
+        Press(device)
         Assert.True(PumpUntil(Function() Not main.lblInhibitActive.Visible))
         Assert.True(PumpUntil(Function() device.Targets().Skip(inhibitedAt).Any(Function(target) Math.Abs(target - 100) < 0.1)))
-    End Sub
-
-    ''' <summary>Holds the palm switch long enough for two reads, then lets go.</summary>
-    Private Sub Press()
-        device.PalmPressed = True
-        Pump(400)
-        device.PalmPressed = False
     End Sub
 
     <Fact>

@@ -45,6 +45,13 @@ Friend Module Ui
         Next
     End Sub
 
+    ''' <summary>Holds the palm switch long enough for two reads, then lets go.</summary>
+    Friend Sub Press(ByVal device As Thruster)
+        device.PalmPressed = True
+        Pump(400)
+        device.PalmPressed = False
+    End Sub
+
     ''' <summary>Moves a slider the way a user does: the value, then its Scroll event.</summary>
     Friend Sub Slide(ByVal slider As TrackBar, ByVal value As Integer)
         slider.Value = value
