@@ -80,6 +80,15 @@ Module Module1
 
     End Sub
 
+    ''' <summary>
+    ''' Seconds from start to now on Timer, which counts seconds since midnight: a start before
+    ''' midnight and a now after it are a day apart on that count, and that day is added back.
+    ''' </summary>
+    Function seconds_since(ByVal start As Double) As Double
+        seconds_since = DateAndTime.Timer - start
+        If seconds_since < -43200 Then seconds_since = seconds_since + 86400
+    End Function
+
     Sub parse_data(ByRef robocommand As String)
         Dim original As String
         Dim checksum As Int16

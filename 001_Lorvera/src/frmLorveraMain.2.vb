@@ -95,7 +95,7 @@ Partial Class frmLorveraMain
             Text3.Text = Timer
 
 
-            While Timer < starttime + TimeOut
+            While seconds_since(starttime) < TimeOut
                 ' Reads only once more than 15 bytes are waiting. A shorter reply is never read
                 ' and ends as a timeout.
                 If myComPort.BytesToRead > 15 Then
@@ -160,7 +160,7 @@ Partial Class frmLorveraMain
 
             ' A good reply exits the loop before the deadline, so reaching this branch means no
             ' usable reply arrived in time.
-            If Timer >= starttime + TimeOut Then
+            If seconds_since(starttime) >= TimeOut Then
                 error_count = error_count + 1
                 txtErrorCount.Text = error_count
                 response = "000000000000"

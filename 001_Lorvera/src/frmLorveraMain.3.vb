@@ -204,7 +204,7 @@ Partial Friend Class frmLorveraMain
                 End If
                 parse_n_send("0n0000000000")     'read home switch status
                 receive()
-                doevents1.Text = response
+                doevents1 = response
                 If Len(response) > 11 Then
                     ' The protocol 1 reply carries the switch bit in character 10, and protocol 2
                     ' carries it in character 11. The switch must read "1" on two ticks in a row
@@ -267,7 +267,7 @@ Partial Friend Class frmLorveraMain
                 COMMANDSTRING = "010390030002" 'read home switch status
                 send(":" & COMMANDSTRING & Calculate_LRC(COMMANDSTRING))
                 receive()
-                doevents1.Text = response
+                doevents1 = response
                 If Len(response) > 11 Then
                     If Mid(response, 11, 1) = "1" Then
                         Check1(0).CheckState = 1
@@ -331,7 +331,7 @@ Partial Friend Class frmLorveraMain
                             ' before the new velocity goes out. This blocks the UI thread for that
                             ' time.
                             myTimer = Timer
-                            Do While Timer < (myTimer + holdvel)
+                            Do While seconds_since(myTimer) < holdvel
                                 'do nothing!
                             Loop
                         End If
@@ -368,8 +368,6 @@ Partial Friend Class frmLorveraMain
                     receive()
                     If Mid(response, 11, 1) = "F" Then
                         step_segment = 1
-                        ' Only this protocol 1 path counts cycles, so the rate shown stays 0 under
-                        ' protocol 2.
                         cycles_per_min = cycles_per_min + 1
                     End If
                 End If
@@ -422,7 +420,7 @@ Partial Friend Class frmLorveraMain
                                 holdvel = 0.2
                             End If
                             myTimer = Timer
-                            Do While Timer < (myTimer + holdvel)
+                            Do While seconds_since(myTimer) < holdvel
                                 'do nothing!
                             Loop
                         End If
@@ -474,6 +472,7 @@ Partial Friend Class frmLorveraMain
 
                     If Mid(response, 11, 1) = "8" Or Mid(response, 11, 1) = "9" Then
                         step_segment = 1
+                        cycles_per_min = cycles_per_min + 1
                     End If
                 End If
 

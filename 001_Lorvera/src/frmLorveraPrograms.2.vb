@@ -6,14 +6,16 @@ Partial Friend Class frmLorveraPrograms
 	Inherits System.Windows.Forms.Form
 
 	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNext.Click
+        Dim first_index As Short = array_index
         If array_index < control_array_count Then
             array_index = array_index + 1
         Else
             array_index = 0
         End If
-        ' At least one step must be checked, because this loop has no other exit. It wraps at 15,
-        ' not at control_array_count.
+        ' With no step checked, the loop comes back round to the step it started from and stays
+        ' there. It wraps at 15, not at control_array_count.
         While StepEnabledArray(array_index).CheckState = System.Windows.Forms.CheckState.Unchecked
+            If array_index = first_index Then Exit Sub
             array_index = array_index + 1
             txtStepDisplay.Text = CStr(array_index + 1)
             If array_index > 15 Then
@@ -28,7 +30,7 @@ Partial Friend Class frmLorveraPrograms
         Dim Delay, starttime
         Delay = 0.2
         starttime = Timer
-        While Timer < (starttime + Delay)
+        While seconds_since(starttime) < Delay
         End While
         ' In manual mode a fixed "0v" command is sent. In auto mode the step's own velocity string
         ' is sent and the step timing restarts.
@@ -174,6 +176,7 @@ Partial Friend Class frmLorveraPrograms
 	End Sub
 	
 	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPrevious.Click
+        Dim first_index As Short = array_index
         If array_index > 0 Then
             array_index = array_index - 1
             txtStepDisplay.Text = CStr(array_index + 1)
@@ -182,6 +185,7 @@ Partial Friend Class frmLorveraPrograms
             array_index = control_array_count
         End If
         While StepEnabledArray(array_index).CheckState = System.Windows.Forms.CheckState.Unchecked
+            If array_index = first_index Then Exit Sub
             array_index = array_index - 1
             txtStepDisplay.Text = CStr(array_index + 1)
             If array_index < 0 Then
@@ -198,7 +202,7 @@ Partial Friend Class frmLorveraPrograms
         Dim Delay, starttime
         Delay = 0.2
         starttime = Timer
-        While Timer < (starttime + Delay)
+        While seconds_since(starttime) < Delay
         End While
 
         ' Unlike Next, this always sends the step's own velocity string and resets steptime_start,
@@ -261,7 +265,8 @@ Partial Friend Class frmLorveraPrograms
 		FileOpen(1, File1.Path & "\" & tempProgram, OpenMode.Input)
 		
         ' Reads exactly control_array_count + 1 records. The local names do not match the fields;
-        ' the comment below gives the real order.
+        ' the comment below gives the real order. A short or bad file still lets go of file 1.
+        Try
         For index = 0 To control_array_count
 			Input(1, Pos)
 			Input(1, SlideSpeed)
@@ -275,8 +280,8 @@ Partial Friend Class frmLorveraPrograms
 			If CInt(Pos) > Max_Pos_Slider.Maximum Then
 				MsgBox("The program you are loading exceeds the maximum stroke of your Lorvera System")
 				Pos = Max_Pos_Slider.Maximum
-				SlideSpeed = Max_Pos_Slider.Maximum
-				speed = Max_Pos_Slider.Maximum
+				If CInt(SlideSpeed) > Max_Pos_Slider.Maximum Then SlideSpeed = Max_Pos_Slider.Maximum
+				If CInt(speed) > Max_Pos_Slider.Maximum Then speed = Max_Pos_Slider.Maximum
 			End If
 			Max_Pos_Slider.Value = CInt(Pos)
 			Pos_SliderArray(index).Value = CInt(SlideSpeed)
@@ -287,8 +292,9 @@ Partial Friend Class frmLorveraPrograms
             ' The stored value is the numeric CheckState (0, 1 or 2).
             StepEnabledArray(index).CheckState = CShort(NeuValue)
         Next index
-		
+        Finally
 		FileClose(1)
+        End Try
 		File1.Visible = False
 		cmdCancelOpen.Visible = False
 	End Sub
@@ -505,7 +511,7 @@ Partial Friend Class frmLorveraPrograms
 		If paused = 0 And tmrAutoMode.Enabled = True Then
 			tmrAutoMode.Enabled = False
 			paused = 1
-			pausedtime = Timer - steptime_start
+			pausedtime = seconds_since(steptime_start)
 			cmdPause.Text = "Resume"
 		ElseIf paused = 1 Then
 			paused = 0
@@ -524,11 +530,11 @@ Partial Friend Class frmLorveraPrograms
 	Private Sub tmrAutoMode_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrAutoMode.Tick
 		On Error Resume Next
 		If program_inhibit_flag = False Then
-			If Timer - steptime_start >= steptime_array(array_index) Then
+			If seconds_since(steptime_start) >= steptime_array(array_index) Then
 				Call Command5_Click(cmdNext, eventArgs)
 				lblStep.Text = CStr(array_index + 1)
 			End If
-			lblTime.Text = CStr(CInt(steptime_start + steptime_array(array_index) - Timer))
+			lblTime.Text = CStr(CInt(steptime_array(array_index) - seconds_since(steptime_start)))
 
 			If step_segment = 1 Then
 				COMMANDSTRING = parsed_pullback_position_array(array_index)

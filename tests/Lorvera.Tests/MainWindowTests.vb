@@ -46,6 +46,8 @@ Public Class MainWindowTests
         Assert.Equal("Lorvera Connected", Program.frmLorveraPrograms.lblConnectionStatus(0).Text)
         Assert.True(main.connectionLED.Visible)
         Assert.True(main.btnRun.Enabled)
+        ' The palm timer's ticks ran without an error.
+        Assert.Equal("0", main.lblErrors.Text)
     End Sub
     <Theory, InlineData(1), InlineData(2)>
     Public Sub DepthAndMaxStrokeMoveTheThrusterByHand(ByVal protocol As Integer)
@@ -75,7 +77,7 @@ Public Class MainWindowTests
         Assert.Equal(unitsASecond, device.Speed, 0)
         Assert.Equal({90.0, 100.0, 90.0, 100.0}, device.Targets().Skip(ranFrom).Take(4).Select(Function(target) Math.Round(target)))
         Raise(main.Timer1, "OnTick", EventArgs.Empty)
-        If protocol = 1 Then Assert.NotEqual("0", main.txtCycles_per_min.Text)
+        Assert.NotEqual("0", main.txtCycles_per_min.Text)
         main.btnStop2.PerformClick()
         Assert.True(main.btnRun.Enabled)
         Assert.True(PumpUntil(Function() Math.Abs(device.Position - 90) < 0.1))

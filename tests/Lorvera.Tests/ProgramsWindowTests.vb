@@ -212,6 +212,11 @@ Public Class ProgramsWindowTests
     <Fact>
     Public Sub NextAndPreviousWrapAndSkipDisabledSteps()
         Open(0)
+        ' With no step ticked, Next and Previous stay where they are.
+        array_index = 0
+        programs.cmdNext.PerformClick()
+        programs.cmdPrevious.PerformClick()
+        Assert.Equal("1", programs.txtStepDisplay.Text)
         For Each index As Integer In {1, 4, 14}
             CType(programs.Controls("_chkStepEnabled_" & index), CheckBox).Checked = True
         Next
