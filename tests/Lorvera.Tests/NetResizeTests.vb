@@ -11,6 +11,9 @@ Public Class NetResizeTests
         Private ReadOnly components As New Container
         Friend ReadOnly Resizer As NetResize
         Friend ReadOnly Box As New Button
+        Friend ReadOnly Holder As New Panel
+        Friend ReadOnly Inner As New Label
+        Friend ReadOnly Tabs As New TabControl
 
         Sub New(ByVal formName As String, ByVal saveLayout As Boolean)
             Resizer = New NetResize(components)
@@ -19,6 +22,13 @@ Public Class NetResizeTests
             Box.SetBounds(20, 10, 100, 40)
             Box.Font = New Font("Arial", 8.0!)
             Controls.Add(Box)
+            Holder.SetBounds(130, 10, 60, 40)
+            Inner.SetBounds(2, 2, 20, 10)
+            Holder.Controls.Add(Inner)
+            Controls.Add(Holder)
+            Tabs.SetBounds(20, 60, 100, 30)
+            Tabs.ItemSize = New Size(40, 20)
+            Controls.Add(Tabs)
             ' As in the designer's code: the component takes its form before the form's size is
             ' set, and that size becomes the original the ratios are measured against.
             Resizer.AutoSaveLayout = saveLayout
@@ -45,11 +55,22 @@ Public Class NetResizeTests
     <Fact>
     Public Sub ControlsRescaleWithTheHostedForm()
         Using host As New HostForm("ResizeHost", False)
+            host.Resizer.ExcludedResize(host.Holder, NetResize.ExcludedResizeEnum.erChildren) = True
             host.ClientSize = New Size(400, 200)
             Assert.Equal(New Rectangle(40, 20, 200, 80), host.Box.Bounds)
             Assert.Equal(16.0!, host.Box.Font.Size)
+            ' A panel whose children are excluded scales, and its children keep their bounds.
+            Assert.Equal(New Rectangle(260, 20, 120, 80), host.Holder.Bounds)
+            Assert.Equal(New Rectangle(2, 2, 20, 10), host.Inner.Bounds)
             host.ClientSize = New Size(200, 100)
             Assert.Equal(New Rectangle(20, 10, 100, 40), host.Box.Bounds)
+            ' Tab headers grow by a small enlargement as it is, not by a whole number.
+            host.ClientSize = New Size(220, 110)
+            Assert.Equal(New Size(44, 22), host.Tabs.ItemSize)
+            ' Setting the original takes the current size as the reference the ratios start from.
+            host.Resizer.OriginalFormClientRectangle = host.ClientRectangle
+            host.ClientSize = New Size(440, 220)
+            Assert.Equal(New Size(80, 40), host.Tabs.ItemSize)
         End Using
     End Sub
 

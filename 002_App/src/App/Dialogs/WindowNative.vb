@@ -167,11 +167,12 @@ Friend Class WindowNative
     ''' </summary>
     Public Shared Function CeilingToInt(ByVal DoubleValue As Double) As Integer
         Dim exact As Double = Math.Truncate(DoubleValue)
-        If DoubleValue - exact <> 0.0 Then
+        If DoubleValue - exact > 0.0 Then
             exact += 1
         End If
-        ' Example: 2.3 truncates to 2 and has a fraction, so it becomes 3. 4.0 stays 4. CInt
-        ' throws OverflowException for NaN or for values outside the Integer range.
+        ' Example: 2.3 truncates to 2 and has a fraction, so it becomes 3. 4.0 stays 4, and -2.3
+        ' truncates upward to -2 already. CInt throws OverflowException for NaN or for values
+        ' outside the Integer range.
         Return CInt(exact)
     End Function
 

@@ -171,8 +171,9 @@ Namespace Brarevia.NetResize
     Public Sub New(ByVal oForm As Form, ByVal iWidth As Integer, ByVal iHeight As Integer)
       MyClass.New()
       ' The WithEvents assignment hooks the Handles routines for this form. Unlike the
-      ' ParentControl setter, it neither sets KeyPreview nor adds the Disposed handler.
+      ' ParentControl setter, it does not set KeyPreview.
       Me.m_ParentForm = oForm
+      AddHandler m_ParentForm.Disposed, AddressOf Me.OnSourceControlDisposed
       ' The size is applied only when both values are above 0. It is applied before the original
       ' state is captured below, so the new size becomes the reference.
       If iWidth > 0 AndAlso iHeight > 0 Then Me.m_ParentForm.Size = New Size(iWidth, iHeight)
@@ -1318,7 +1319,7 @@ Namespace Brarevia.NetResize
       For Each oControl As Control In ctrlCollection
         RemoveObjectInfo(oControl)
         If CheckDock(oControl) Then
-          RemoveObjectInfo(oControl)
+          RemoveControls(oControl.Controls)
         End If
       Next
     End Sub
@@ -1442,7 +1443,7 @@ Namespace Brarevia.NetResize
             ' Tab headers follow the larger of the font ratio and the axis ratio, so they never
             ' scale below the font ratio. Negative results are clamped to 0.
             If TypeOf oCtrl Is TabControl Then
-              Dim sngRatioWCtrl As Single = WindowNative.CeilingToInt(Math.Max(sngRatioFont, sngRatioX))
+              Dim sngRatioWCtrl As Single = Math.Max(sngRatioFont, sngRatioX)
               Dim sngRatioHCtrl As Single = Math.Max(sngRatioFont, sngRatioY)
               Dim iWidthItem As Integer = CInt(CSng(oInfo._originalSize.Width * sngRatioWCtrl))
               Dim iHeightItem As Integer = CInt(CSng(oInfo._originalSize.Height * sngRatioHCtrl))
@@ -1788,7 +1789,7 @@ Namespace Brarevia.NetResize
 
       If CheckDock(oControl) Then
         For Each ctrlChild As Control In oControl.Controls
-          Me.AddExcludedControl(dicCtrl, ctrlChild, excludeType)
+          Me.AddExcludedControl(dicCtrl, ctrlChild, ExcludedResizeEnum.erAll)
         Next
       End If
     End Sub
@@ -1881,8 +1882,8 @@ Namespace Brarevia.NetResize
         ' and with a visible form that has a handle.
         bRedrawOff = Not (_enResizeMode <> ResizeModeEnum.rmAdvanced OrElse Not _bFormLoaded OrElse m_ParentForm.InvokeRequired OrElse Not m_ParentForm.IsHandleCreated OrElse Not m_ParentForm.Visible)
 
-        ' The original rectangle, adjusted for docked areas, is computed once on the first pass
-        ' and reused after that.
+        ' The original rectangle, adjusted for docked areas, is computed on the first pass after
+        ' each capture of the original and reused after that.
         If _rectOrgFormClientAdapted.IsEmpty Then
           _rectOrgFormClientAdapted = Me.GetFreeClientArea(m_ParentForm, _rectOrgFormClientRect)
         End If
@@ -1977,6 +1978,7 @@ Namespace Brarevia.NetResize
                 _iFormOriginalHeight = .RestoreBounds.Height
                 _enFormOriginalState = .WindowState
                 _rectOrgFormClientRect = m_ParentForm.ClientRectangle
+                _rectOrgFormClientAdapted = Rectangle.Empty
                 _sngLastScaleRatio = 1
                 _sngLastScaleRatioY = 1
                 _sngLastScaleRatioX = 1
