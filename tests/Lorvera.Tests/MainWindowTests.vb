@@ -30,6 +30,26 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub StartShowsTheDisclaimerThenRunsTheMainWindowUntilExit()
+        Dim shown As New List(Of String)
+        Using user As New Timer With {.Interval = 100}
+            AddHandler user.Tick, Sub()
+                                      If Program.frmLorveraDisclaimer.Visible Then
+                                          shown.Add("disclaimer")
+                                          Program.frmLorveraDisclaimer.cmdAccept.PerformClick()
+                                      ElseIf main.Visible Then
+                                          shown.Add("main")
+                                          user.Stop()
+                                          main.btnExit.PerformClick()
+                                      End If
+                                  End Sub
+            user.Start()
+            Module1.Main()
+        End Using
+        Assert.Equal({"disclaimer", "main"}, shown)
+    End Sub
+
+    <Fact>
     Public Sub ConnectReportsAMissingDevice()
         main.btnConn.PerformClick()
         Assert.Equal("LORVERA NOT CONNECTED", main.lblConnectionStatus(3).Text)
