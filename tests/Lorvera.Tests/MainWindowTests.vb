@@ -111,16 +111,7 @@ Public Class MainWindowTests
         Connect(protocol)
         Slide(main.Vel_Slider2, 1000)
         main.btnRun.PerformClick()
-        Assert.True(PumpUntil(Function() device.Targets().Count >= 4))
-        Press(device)
-        Assert.True(PumpUntil(Function() main.lblInhibitActive.Visible))
-        Assert.True(PumpUntil(Function() Math.Abs(device.Position - 90) < 0.1))
-        Dim inhibitedAt As Integer = device.Targets().Count
-        Pump(500)
-        Assert.True(device.Targets().Skip(inhibitedAt).All(Function(target) Math.Abs(target - 90) < 0.1))
-        Press(device)
-        Assert.True(PumpUntil(Function() Not main.lblInhibitActive.Visible))
-        Assert.True(PumpUntil(Function() device.Targets().Skip(inhibitedAt).Any(Function(target) Math.Abs(target - 100) < 0.1)))
+        AssertAPressInhibitsAndASecondResumes(device, main.lblInhibitActive, 90, 100)
     End Sub
 
     <Fact>

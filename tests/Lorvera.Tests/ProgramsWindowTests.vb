@@ -237,16 +237,7 @@ Public Class ProgramsWindowTests
         Slide(programs.Max_Pos_Slider, 200)
         SetStep(0, 100, 50, 1000, 50, "30", True)
         programs.cmdPlay.PerformClick()
-        Assert.True(PumpUntil(Function() device.Targets().Count >= 4))
-        Press(device)
-        Assert.True(PumpUntil(Function() programs.lblProgramInhibitActive.Visible))
-        Assert.True(PumpUntil(Function() Math.Abs(device.Position - 50) < 0.1))
-        Dim inhibitedAt As Integer = device.Targets().Count
-        Pump(500)
-        Assert.True(device.Targets().Skip(inhibitedAt).All(Function(target) Math.Abs(target - 50) < 0.1))
-        Press(device)
-        Assert.True(PumpUntil(Function() Not programs.lblProgramInhibitActive.Visible))
-        Assert.True(PumpUntil(Function() device.Targets().Skip(inhibitedAt).Any(Function(target) Math.Abs(target - 100) < 0.1)))
+        AssertAPressInhibitsAndASecondResumes(device, programs.lblProgramInhibitActive, 50, 100)
     End Sub
 
     <Fact>

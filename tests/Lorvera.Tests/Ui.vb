@@ -52,6 +52,23 @@ Friend Module Ui
         device.PalmPressed = False
     End Sub
 
+    ''' <summary>
+    ''' Once the cycle runs: a palm press shows the inhibit label and holds the thruster at the
+    ''' retract position, and a second press hides it and sends the depth again.
+    ''' </summary>
+    Friend Sub AssertAPressInhibitsAndASecondResumes(ByVal device As Thruster, ByVal inhibitActive As Label, ByVal retract As Double, ByVal depth As Double)
+        Assert.True(PumpUntil(Function() device.Targets().Count >= 4))
+        Press(device)
+        Assert.True(PumpUntil(Function() inhibitActive.Visible))
+        Assert.True(PumpUntil(Function() Math.Abs(device.Position - retract) < 0.1))
+        Dim inhibitedAt As Integer = device.Targets().Count
+        Pump(500)
+        Assert.True(device.Targets().Skip(inhibitedAt).All(Function(target) Math.Abs(target - retract) < 0.1))
+        Press(device)
+        Assert.True(PumpUntil(Function() Not inhibitActive.Visible))
+        Assert.True(PumpUntil(Function() device.Targets().Skip(inhibitedAt).Any(Function(target) Math.Abs(target - depth) < 0.1)))
+    End Sub
+
     ''' <summary>Moves a slider the way a user does: the value, then its Scroll event.</summary>
     Friend Sub Slide(ByVal slider As TrackBar, ByVal value As Integer)
         slider.Value = value
