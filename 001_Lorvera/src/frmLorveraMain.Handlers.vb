@@ -163,7 +163,7 @@ Partial Friend Class frmLorveraMain
     ''' Each tick resends the retract position unless the depth slider is held, and then reads the
     ''' inhibit switch.
     ''' </summary>
-    Private Sub Timer4_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrPalmControl.Tick
+    Private Sub tmrPalmControl_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrPalmControl.Tick
         Dim doevents1 As Object
         doevents1 = ""
         On Error Resume Next
@@ -308,7 +308,7 @@ Partial Friend Class frmLorveraMain
     ''' through several of them. When the speed has changed, step 1 spends its tick sending only the
     ''' velocity, and motion resumes on the next tick.
     ''' </summary>
-    Private Sub TimerAutomode_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrAutomode.Tick
+    Private Sub tmrAutomode_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrAutomode.Tick
         Dim holdvel As Double = 0
         On Error Resume Next
         Dim myTimer As Object
@@ -759,7 +759,7 @@ Partial Friend Class frmLorveraMain
         ' range divides 2^32.
         Return CInt(minValue + (BitConverter.ToUInt32(buffer, 0) Mod range))
     End Function
-    Private Sub UpdateSQL(ByVal sender As Object, ByVal e As EventArgs) Handles btnSendPWtoSQL.Click
+    Private Sub btnSendPWtoSQL_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSendPWtoSQL.Click
         ' Makes a 5-digit numeric password and copies it with the username to the clipboard. The
         ' flag is set last, after both values exist.
         txtControlPassword.Text = RandomString(5, 5)
@@ -809,7 +809,7 @@ Partial Friend Class frmLorveraMain
                 Do While runFlag
                     Using reader As MySqlConnector.MySqlDataReader = read.ExecuteReader()
                         If reader.Read() Then
-                            Invoke(New SetTextCallback(AddressOf SetText), reader("speed").ToString())
+                            Invoke(New SetTextCallback(AddressOf SetText_speed), reader("speed").ToString())
                             Invoke(New SetTextCallback(AddressOf SetText_inuse_minutes), reader("inuse_minutes").ToString())
                         End If
                     End Using
@@ -829,7 +829,7 @@ Partial Friend Class frmLorveraMain
         End Try
 
     End Sub
-    Private Sub SetText(ByVal [text] As String)
+    Private Sub SetText_speed(ByVal [text] As String)
         'sets the speed based on the SQL value
 
         txtSQLSpeed.Text = [text]

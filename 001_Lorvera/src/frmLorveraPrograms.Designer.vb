@@ -7,7 +7,7 @@ Partial Friend Class frmLorveraPrograms
     Dim Pos_SliderArray(control_array_count) As System.Windows.Forms.TrackBar
     Dim Max_Stroke_SliderArray(control_array_count) As System.Windows.Forms.TrackBar
     Dim Vel_SliderArray(control_array_count) As System.Windows.Forms.TrackBar
-    Dim Accel_SliderArrayl(control_array_count) As System.Windows.Forms.TrackBar
+    Dim Accel_SliderArray(control_array_count) As System.Windows.Forms.TrackBar
     Dim StepTimeArray(control_array_count) As System.Windows.Forms.TextBox
     Dim StepEnabledArray(control_array_count) As System.Windows.Forms.CheckBox
     Dim PositionLabelArray(control_array_count) As System.Windows.Forms.Label

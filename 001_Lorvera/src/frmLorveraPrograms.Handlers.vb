@@ -5,7 +5,7 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class frmLorveraPrograms
 	Inherits System.Windows.Forms.Form
 
-	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNext.Click
+	Private Sub cmdNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNext.Click
         Dim first_index As Short = array_index
         If array_index < control_array_count Then
             array_index = array_index + 1
@@ -49,7 +49,7 @@ Partial Friend Class frmLorveraPrograms
         End If
 	End Sub
 	
-	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStop.Click
+	Private Sub cmdStop_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdStop.Click
         Call enable_all_controls()
         cmdStop.Enabled = 0
         cmdPlay.Enabled = 1
@@ -112,7 +112,7 @@ Partial Friend Class frmLorveraPrograms
 				
 				' For example, smoothness 50 gives 0.5 * 5883.99 / 12 = 245.17, which Hex rounds
 				' to "F5" and pads to "00F5".
-				accel_ms = (Accel_SliderArrayl(index).Value * 0.01) * 5883.99 / 12
+				accel_ms = (Accel_SliderArray(index).Value * 0.01) * 5883.99 / 12
 				accel_ms_str = Hex(accel_ms)
 				' Left-pads to 4 hex digits. Longer values are kept whole, which lengthens the
 				' command.
@@ -163,7 +163,7 @@ Partial Friend Class frmLorveraPrograms
 				' For example, velocity 120 gives 4800, written as "000012C0". Smoothness 50 gives
 				' CInt(30) = 30, written as "001E".
 				Dim velocity_value As Integer = Vel_SliderArray(index).Value * 40
-				Dim accel_value As Integer = CInt(Accel_SliderArrayl(index).Value * 0.6)
+				Dim accel_value As Integer = CInt(Accel_SliderArray(index).Value * 0.6)
 				
 				velocity_hex = "01109904000306" & velocity_value.ToString("X8") & accel_value.ToString("X4")
 				velocity_accel_array(index) = ":" & velocity_hex & Calculate_LRC(velocity_hex)
@@ -175,7 +175,7 @@ Partial Friend Class frmLorveraPrograms
 		
 	End Sub
 	
-	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPrevious.Click
+	Private Sub cmdPrevious_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPrevious.Click
         Dim first_index As Short = array_index
         If array_index > 0 Then
             array_index = array_index - 1
@@ -222,7 +222,7 @@ Partial Friend Class frmLorveraPrograms
         For index = 0 To control_array_count
 			' Writes one record per step. Each record repeats Max_Pos_Slider.Value first.
 			' LoadProgramFile reads the fields in this order.
-			WriteLine(1, Max_Pos_Slider.Value, Pos_SliderArray(index).Value, Max_Stroke_SliderArray(index).Value, Vel_SliderArray(index).Value, Accel_SliderArrayl(index).Value, StepTimeArray(index).Text, StepEnabledArray(index).CheckState) ' Save to file
+			WriteLine(1, Max_Pos_Slider.Value, Pos_SliderArray(index).Value, Max_Stroke_SliderArray(index).Value, Vel_SliderArray(index).Value, Accel_SliderArray(index).Value, StepTimeArray(index).Text, StepEnabledArray(index).CheckState) ' Save to file
 		Next index
 		FileClose(1)
 		frmSaveFile.Visible = False
@@ -276,7 +276,7 @@ Partial Friend Class frmLorveraPrograms
 			Input(1, enabled)
             Input(1, NeuValue)
             'Save file, in order, is:
-			'Max_Pos_Slider.Value, Pos_SliderArray(index).Value, Max_Stroke_SliderArray(index).Value, Vel_SliderArray(index).Value, Accel_SliderArrayl(index).Value, StepTimeArray(index).Text, StepEnabledArray(index).CheckState)
+			'Max_Pos_Slider.Value, Pos_SliderArray(index).Value, Max_Stroke_SliderArray(index).Value, Vel_SliderArray(index).Value, Accel_SliderArray(index).Value, StepTimeArray(index).Text, StepEnabledArray(index).CheckState)
 			If CInt(Pos) > Max_Pos_Slider.Maximum Then
 				MsgBox("The program you are loading exceeds the maximum stroke of your Lorvera System")
 				Pos = Max_Pos_Slider.Maximum
@@ -287,7 +287,7 @@ Partial Friend Class frmLorveraPrograms
 			Pos_SliderArray(index).Value = CInt(SlideSpeed)
             Max_Stroke_SliderArray(index).Value = CInt(speed)
 			Vel_SliderArray(index).Value = CInt(SlideDelay)
-			Accel_SliderArrayl(index).Value = CInt(steptime_milliseconds)
+			Accel_SliderArray(index).Value = CInt(steptime_milliseconds)
 			StepTimeArray(index).Text = enabled
             ' The stored value is the numeric CheckState (0, 1 or 2).
             StepEnabledArray(index).CheckState = CShort(NeuValue)
@@ -328,9 +328,9 @@ Partial Friend Class frmLorveraPrograms
 		For row = 0 To control_array_count
 			Dim marked As Boolean = (row = index)
 			Pos_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Pos_SliderArray_default_color)
-			Max_Stroke_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Max_Stroke_SliderArrayy_default_color)
+			Max_Stroke_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Max_Stroke_SliderArray_default_color)
 			Vel_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Vel_SliderArray_default_color)
-			Accel_SliderArrayl(row).BackColor = If(marked, System.Drawing.Color.Olive, Accel_SliderArrayl_default_color)
+			Accel_SliderArray(row).BackColor = If(marked, System.Drawing.Color.Olive, Accel_SliderArray_default_color)
 			StepTimeArray(row).BackColor = If(marked, System.Drawing.Color.Olive, StepTimeArray_default_color)
 		Next row
 	End Sub
@@ -344,7 +344,7 @@ Partial Friend Class frmLorveraPrograms
 			Pos_SliderArray(row).Enabled = True
 			Max_Stroke_SliderArray(row).Enabled = True
 			Vel_SliderArray(row).Enabled = True
-			Accel_SliderArrayl(row).Enabled = True
+			Accel_SliderArray(row).Enabled = True
 			StepTimeArray(row).Enabled = True
 			StepEnabledArray(row).Enabled = True
 		Next row
@@ -363,7 +363,7 @@ Partial Friend Class frmLorveraPrograms
             PositionLabelArray(index).Text = VB6.Format(Pos_SliderArray(index).Value / 25.4, "###0.00")
             MaxStrokeLabelArray(index).Text = VB6.Format(Max_Stroke_SliderArray(index).Value / 25.4, "###0.00")
             VelocityLabelArray(index).Text = CStr(Vel_SliderArray(index).Value / 10)
-            SmoothnessLabelArray(index).Text = CStr(Accel_SliderArrayl(index).Value)
+            SmoothnessLabelArray(index).Text = CStr(Accel_SliderArray(index).Value)
             TXTMaxPosition.Text = VB6.Format(Max_Pos_Slider.Value / 25.4, "###0.00")
         Next index
         Timermanual.Enabled = True
@@ -384,7 +384,7 @@ Partial Friend Class frmLorveraPrograms
 			Pos_SliderArray(index) = Controls("_Pos_Slider1_" & index)
 			Max_Stroke_SliderArray(index) = Controls("_Max_Stroke_Slider_" & index)
 			Vel_SliderArray(index) = Controls("_Vel_Slider2_" & index)
-			Accel_SliderArrayl(index) = Controls("_Accel_Slider3_" & index)
+			Accel_SliderArray(index) = Controls("_Accel_Slider3_" & index)
 			PositionLabelArray(index) = Controls("_txtPosition_" & index)
 			MaxStrokeLabelArray(index) = Controls("_txtMaxStroke_" & index)
 			VelocityLabelArray(index) = Controls("_txtVelocity_" & index)
@@ -392,12 +392,12 @@ Partial Friend Class frmLorveraPrograms
 			AddHandler Pos_SliderArray(index).Scroll, AddressOf update_sliders_and_labels
 			AddHandler Max_Stroke_SliderArray(index).Scroll, AddressOf update_sliders_and_labels
 			AddHandler Vel_SliderArray(index).Scroll, AddressOf update_sliders_and_labels
-			AddHandler Accel_SliderArrayl(index).Scroll, AddressOf update_sliders_and_labels
+			AddHandler Accel_SliderArray(index).Scroll, AddressOf update_sliders_and_labels
 		Next index
 		Pos_SliderArray_default_color = _Pos_Slider1_0.BackColor
-		Max_Stroke_SliderArrayy_default_color = _Max_Stroke_Slider_0.BackColor
+		Max_Stroke_SliderArray_default_color = _Max_Stroke_Slider_0.BackColor
 		Vel_SliderArray_default_color = _Vel_Slider2_0.BackColor
-		Accel_SliderArrayl_default_color = _Accel_Slider3_0.BackColor
+		Accel_SliderArray_default_color = _Accel_Slider3_0.BackColor
 		StepTimeArray_default_color = _txtSteptime_0.BackColor
 	End Sub
 
@@ -477,7 +477,7 @@ Partial Friend Class frmLorveraPrograms
 			Pos_SliderArray(row).Enabled = False
 			Max_Stroke_SliderArray(row).Enabled = False
 			Vel_SliderArray(row).Enabled = False
-			Accel_SliderArrayl(row).Enabled = False
+			Accel_SliderArray(row).Enabled = False
 			StepTimeArray(row).Enabled = False
 			StepEnabledArray(row).Enabled = False
 		Next row
@@ -522,7 +522,7 @@ Partial Friend Class frmLorveraPrograms
 	End Sub
 
 	''' <summary>
-	''' The run of the main window (TimerAutomode_Tick) for the current step: segment 1 sends its
+	''' The run of the main window (tmrAutomode_Tick) for the current step: segment 1 sends its
 	''' retract position, 2 waits for the move to complete, 3 sends its depth, 4 waits again. Once
 	''' the step's time is up, playback goes on to the next enabled step as Next does. The palm
 	''' switch inhibits and resumes it.
@@ -531,7 +531,7 @@ Partial Friend Class frmLorveraPrograms
 		On Error Resume Next
 		If program_inhibit_flag = False Then
 			If seconds_since(steptime_start) >= steptime_array(array_index) Then
-				Call Command5_Click(cmdNext, eventArgs)
+				Call cmdNext_Click(cmdNext, eventArgs)
 				lblStep.Text = CStr(array_index + 1)
 			End If
 			lblTime.Text = CStr(CInt(steptime_array(array_index) - seconds_since(steptime_start)))
@@ -618,7 +618,7 @@ Partial Friend Class frmLorveraPrograms
 
 	''' <summary>
 	''' While nothing plays, holds the thruster at the selected step's retract position and reads
-	''' the palm switch, as the main window's palm timer (Timer4_Tick) does with its sliders.
+	''' the palm switch, as the main window's palm timer (tmrPalmControl_Tick) does with its sliders.
 	''' </summary>
 	Private Sub Timermanual_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timermanual.Tick
 		Dim final_val As Integer

@@ -77,9 +77,9 @@ Partial Friend Class frmLorveraPrograms
     ''' assigned.
     ''' </summary>
     Private Pos_SliderArray_default_color As Object
-    Private Max_Stroke_SliderArrayy_default_color As Object
+    Private Max_Stroke_SliderArray_default_color As Object
     Private Vel_SliderArray_default_color As Object
-    Private Accel_SliderArrayl_default_color As Object
+    Private Accel_SliderArray_default_color As Object
     Private StepTimeArray_default_color As Object
 
 End Class
