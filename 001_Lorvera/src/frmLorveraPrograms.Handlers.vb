@@ -245,15 +245,15 @@ Partial Friend Class frmLorveraPrograms
 		
 		Dim index As Short
 		
-		Dim Pos, SlideSpeed, speed, SlideDelay, steptime_milliseconds, enabled, NeuValue As String
+		Dim max_depth, depth, max_stroke, speed, smoothness, step_time, step_enabled As String
 		
-		Pos = ""
-		SlideSpeed = ""
+		max_depth = ""
+		depth = ""
+		max_stroke = ""
 		speed = ""
-		SlideDelay = ""
-		steptime_milliseconds = ""
-		enabled = ""
-		NeuValue = ""
+		smoothness = ""
+		step_time = ""
+		step_enabled = ""
 		
 		
 		If tempProgram = "" Then Exit Sub
@@ -264,33 +264,33 @@ Partial Friend Class frmLorveraPrograms
 		
 		FileOpen(1, File1.Path & "\" & tempProgram, OpenMode.Input)
 		
-        ' Reads exactly control_array_count + 1 records. The local names do not match the fields;
-        ' the comment below gives the real order. A short or bad file still lets go of file 1.
+        ' Reads exactly control_array_count + 1 records, in the order the comment below gives. A
+        ' short or bad file still lets go of file 1.
         Try
         For index = 0 To control_array_count
-			Input(1, Pos)
-			Input(1, SlideSpeed)
+			Input(1, max_depth)
+			Input(1, depth)
+			Input(1, max_stroke)
 			Input(1, speed)
-			Input(1, SlideDelay)
-			Input(1, steptime_milliseconds)
-			Input(1, enabled)
-            Input(1, NeuValue)
+			Input(1, smoothness)
+			Input(1, step_time)
+            Input(1, step_enabled)
             'Save file, in order, is:
 			'Max_Pos_Slider.Value, Pos_SliderArray(index).Value, Max_Stroke_SliderArray(index).Value, Vel_SliderArray(index).Value, Accel_SliderArray(index).Value, StepTimeArray(index).Text, StepEnabledArray(index).CheckState)
-			If CInt(Pos) > Max_Pos_Slider.Maximum Then
+			If CInt(max_depth) > Max_Pos_Slider.Maximum Then
 				MsgBox("The program you are loading exceeds the maximum stroke of your Lorvera System")
-				Pos = Max_Pos_Slider.Maximum
-				If CInt(SlideSpeed) > Max_Pos_Slider.Maximum Then SlideSpeed = Max_Pos_Slider.Maximum
-				If CInt(speed) > Max_Pos_Slider.Maximum Then speed = Max_Pos_Slider.Maximum
+				max_depth = Max_Pos_Slider.Maximum
+				If CInt(depth) > Max_Pos_Slider.Maximum Then depth = Max_Pos_Slider.Maximum
+				If CInt(max_stroke) > Max_Pos_Slider.Maximum Then max_stroke = Max_Pos_Slider.Maximum
 			End If
-			Max_Pos_Slider.Value = CInt(Pos)
-			Pos_SliderArray(index).Value = CInt(SlideSpeed)
-            Max_Stroke_SliderArray(index).Value = CInt(speed)
-			Vel_SliderArray(index).Value = CInt(SlideDelay)
-			Accel_SliderArray(index).Value = CInt(steptime_milliseconds)
-			StepTimeArray(index).Text = enabled
+			Max_Pos_Slider.Value = CInt(max_depth)
+			Pos_SliderArray(index).Value = CInt(depth)
+            Max_Stroke_SliderArray(index).Value = CInt(max_stroke)
+			Vel_SliderArray(index).Value = CInt(speed)
+			Accel_SliderArray(index).Value = CInt(smoothness)
+			StepTimeArray(index).Text = step_time
             ' The stored value is the numeric CheckState (0, 1 or 2).
-            StepEnabledArray(index).CheckState = CShort(NeuValue)
+            StepEnabledArray(index).CheckState = CShort(step_enabled)
         Next index
         Finally
 		FileClose(1)
