@@ -119,24 +119,21 @@ Module Module1
     ''' ":01039003000267".
     ''' </summary>
     Public Function Calculate_LRC(ByVal command As String) As String
-        Dim commandNow As String
         Dim byteNow As String
         Dim commandNowTotal As Int16
         commandNowTotal = 0
 
-        commandNow = command
-
-        For i As Int32 = 1 To Len(commandNow) / 2
-            byteNow = Mid(commandNow, (i * 2) - 1, 2)
+        For i As Int32 = 1 To Len(command) / 2
+            byteNow = Mid(command, (i * 2) - 1, 2)
             commandNowTotal = Convert.ToInt32(byteNow, 16) + commandNowTotal
 
         Next
-        Dim cmd1 As Int16
+        Dim lrc As Int16
         ' The running total is Int16, so a body whose byte sum passes 32767 would overflow before
         ' the mask. The short frames built here stay far below that.
-        cmd1 = 0 - commandNowTotal
-        cmd1 = cmd1 And 255
-        Return cmd1.ToString("X2")
+        lrc = 0 - commandNowTotal
+        lrc = lrc And 255
+        Return lrc.ToString("X2")
     End Function
 
 End Module

@@ -20,7 +20,7 @@ Partial Friend Class frmLorveraMain
         txtPosition.Text = Format(Pos_Slider1.Value / 25.4, "###0.00")
         txtPullbackPosition.Text = Format(pullback_pos_slider.Value / 25.4, "###0.00")
         txtVelocity.Text = Format(Vel_Slider2.Value / 10, "###0.0")
-        txtAccel.Text = Format(Accel_Slider3.Value / 1, "###0.0")
+        txtAccel.Text = Format(Accel_Slider3.Value, "###0.0")
         step_segment = 1
     End Sub
     ''' <summary>
@@ -164,8 +164,6 @@ Partial Friend Class frmLorveraMain
     ''' inhibit switch.
     ''' </summary>
     Private Sub tmrPalmControl_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrPalmControl.Tick
-        Dim doevents1 As Object
-        doevents1 = ""
         On Error Resume Next
 
         If system_initialized = True Then
@@ -204,7 +202,6 @@ Partial Friend Class frmLorveraMain
                 End If
                 parse_n_send("0n0000000000")     'read home switch status
                 receive()
-                doevents1 = response
                 If Len(response) > 11 Then
                     ' The protocol 1 reply carries the switch bit in character 10, and protocol 2
                     ' carries it in character 11. The switch must read "1" on two ticks in a row
@@ -267,7 +264,6 @@ Partial Friend Class frmLorveraMain
                 COMMANDSTRING = "010390030002" 'read home switch status
                 send(":" & COMMANDSTRING & Calculate_LRC(COMMANDSTRING))
                 receive()
-                doevents1 = response
                 If Len(response) > 11 Then
                     If Mid(response, 11, 1) = "1" Then
                         Check1(0).CheckState = 1
@@ -311,7 +307,7 @@ Partial Friend Class frmLorveraMain
     Private Sub tmrAutomode_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tmrAutomode.Tick
         Dim holdvel As Double = 0
         On Error Resume Next
-        Dim myTimer As Object
+        Dim wait_start As Object
         If comm_type = 1 Then
             parse_n_send(velocity_hex)
             receive()
@@ -330,8 +326,8 @@ Partial Friend Class frmLorveraMain
                             ' Busy-waits 0.1 s when acceleration is below 15, or 0.2 s below 3,
                             ' before the new velocity goes out. This blocks the UI thread for that
                             ' time.
-                            myTimer = Timer
-                            Do While seconds_since(myTimer) < holdvel
+                            wait_start = Timer
+                            Do While seconds_since(wait_start) < holdvel
                                 'do nothing!
                             Loop
                         End If
@@ -419,8 +415,8 @@ Partial Friend Class frmLorveraMain
                             If Accel_Slider3.Value < 3 Then
                                 holdvel = 0.2
                             End If
-                            myTimer = Timer
-                            Do While seconds_since(myTimer) < holdvel
+                            wait_start = Timer
+                            Do While seconds_since(wait_start) < holdvel
                                 'do nothing!
                             Loop
                         End If
@@ -619,7 +615,7 @@ Partial Friend Class frmLorveraMain
         Dim accel_raw As Short
         Dim i As Object
         If comm_type = 1 Then
-            txtAccel.Text = Format((Accel_Slider3.Value / 1), "###0.0")
+            txtAccel.Text = Format(Accel_Slider3.Value, "###0.0")
             txt_accel(0).Text = Accel_Slider3.Value
             ' Acceleration in protocol 1 is about slider * 4.903. For example, 50 gives 245.17,
             ' which CShort rounds to 245 = "00F5".
@@ -634,7 +630,7 @@ Partial Friend Class frmLorveraMain
             velocity_changed_flag = 1
         Else
 
-            txtAccel.Text = Format((Accel_Slider3.Value / 1), "###0.0")
+            txtAccel.Text = Format(Accel_Slider3.Value, "###0.0")
             txt_accel(0).Text = Accel_Slider3.Value
             Dim velValue As Integer = Vel_Slider2.Value * 60
             Dim accelValue As Integer = Accel_Slider3.Value * 0.6

@@ -76,8 +76,6 @@ Partial Class frmLorveraMain
     ''' </summary>
     Sub receive()
         Dim rtn As String
-        Dim something As Object
-        something = ""
         On Error Resume Next
         If Err.Number <> 0 Then
             MsgBox("COMPORT: not available. Change the CommPort property to another port.")
@@ -123,7 +121,6 @@ Partial Class frmLorveraMain
                         End If
 
                         txtCycles_per_min.Text = "error parsing data"
-                        something.Text = "error parsing data"
                         ' Indices 0 to 3 are the status lines on this form. Index 0 is repeated on
                         ' the programs form.
                         lblConnectionStatus(0).Text = "Lorvera Not Connected"
@@ -169,7 +166,6 @@ Partial Class frmLorveraMain
                 If error_count > 50 Then
 
                     txtCycles_per_min.Text = "error count exceeded"
-                    something.Text = "error count exceeded"
 
                     If myComPort.IsOpen Then
                         myComPort.Close()

@@ -354,7 +354,7 @@ Partial Friend Class frmLorveraPrograms
         Dim index As Integer
         ' Any error, such as a value outside a slider's range, is skipped and the loop continues.
         On Error Resume Next
-        For index = 0 To CInt(control_array_count)
+        For index = 0 To control_array_count
             Pos_SliderArray(index).Maximum = _Pos_Slider1_0.Maximum
             Max_Stroke_SliderArray(index).Maximum = _Max_Stroke_Slider_0.Maximum
             ' A step position is never left above the maximum position.
