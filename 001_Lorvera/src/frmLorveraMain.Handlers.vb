@@ -533,7 +533,7 @@ Partial Friend Class frmLorveraMain
         ftid_Status = FTID_GetDeviceChipID(0, ChipID)
         ' A nonzero status means chip 0 could not be read. LastChipID keeps its old value, so
         ' reconnecting the same board is not logged again.
-        If ftid_Status <> 0 Then
+        If ftid_Status <> FTID_SUCCESS Then
 
             'Board is disconnected
 

@@ -13,12 +13,12 @@ Partial Friend Class frmLorveraPrograms
             array_index = 0
         End If
         ' With no step checked, the loop comes back round to the step it started from and stays
-        ' there. It wraps at 15, not at control_array_count.
+        ' there.
         While StepEnabledArray(array_index).CheckState = System.Windows.Forms.CheckState.Unchecked
             If array_index = first_index Then Exit Sub
             array_index = array_index + 1
             txtStepDisplay.Text = CStr(array_index + 1)
-            If array_index > 15 Then
+            If array_index > control_array_count Then
                 array_index = 0
                 txtStepDisplay.Text = CStr(array_index + 1)
             End If
@@ -233,10 +233,10 @@ Partial Friend Class frmLorveraPrograms
 	
 	Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
 		' Shows the stored position command at the typed index, then advances the index and wraps
-		' after 15.
+		' after the last step.
 		txtArrayItem.Text = position_array(CInt(txtArrayIndex.Text))
 		txtArrayIndex.Text = CStr(CDbl(txtArrayIndex.Text) + 1)
-		If CDbl(txtArrayIndex.Text) > 15 Then txtArrayIndex.Text = CStr(0)
+		If CDbl(txtArrayIndex.Text) > control_array_count Then txtArrayIndex.Text = CStr(0)
 		
 	End Sub
 	
