@@ -81,7 +81,7 @@ Partial Friend Class TextBoxAutoResizer
     If m_NetResize IsNot Nothing Then
       If Not m_NetResize.IsDisposed Then
         ' A newly added child is scaled only when this check passes and text auto-resize is on.
-        If WindowNative.IsResizeExcluded(m_NetResize, Me.HostControl) AndAlso Me._autoResizeText Then
+        If WindowNative.IsChildrenResizeAllowed(m_NetResize, Me.HostControl) AndAlso Me._autoResizeText Then
           m_NetResize.ResizeAddedControl(e.Control)
         End If
 

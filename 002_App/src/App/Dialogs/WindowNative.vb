@@ -118,10 +118,10 @@ Friend Class WindowNative
     ''' <summary>
     ''' Checks the type of a certain control against the settings of the resize component
     ''' </summary>
-    Public Shared Function IsResizeExcluded(ByVal Resize45 As NetResize, ByVal ctrl As Control) As Boolean
+    Public Shared Function IsChildrenResizeAllowed(ByVal resizer As NetResize, ByVal ctrl As Control) As Boolean
         If Not ctrl Is Nothing Then
             ' The key is the full type name, including the namespace.
-            Return Resize45.IsPropertyChildrenResizeAllowed(ctrl.GetType.FullName)
+            Return resizer.IsPropertyChildrenResizeAllowed(ctrl.GetType.FullName)
         Else
             ' A Nothing control returns False without asking the component.
             Return False

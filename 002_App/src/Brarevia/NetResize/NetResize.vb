@@ -456,10 +456,10 @@ Namespace Brarevia.NetResize
     ''' <returns>True if the children must be processed</returns>
     ''' <remarks></remarks>
     Private Function CheckDock(ByVal oControl As Control) As Boolean
-      ' Children are walked only when WindowNative.IsResizeExcluded returns True for the control
-      ' and the control has at least one child. Every recursive add, remove and exclusion routine
-      ' depends on this answer.
-      If WindowNative.IsResizeExcluded(Me, oControl) Then
+      ' Children are walked only when WindowNative.IsChildrenResizeAllowed returns True for the
+      ' control and the control has at least one child. Every recursive add, remove and exclusion
+      ' routine depends on this answer.
+      If WindowNative.IsChildrenResizeAllowed(Me, oControl) Then
         If oControl.Controls Is Nothing OrElse oControl.Controls.Count <= 0 Then
           Return False
         End If
