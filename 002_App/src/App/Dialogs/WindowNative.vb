@@ -5,19 +5,19 @@ Namespace App.Dialogs
 <System.Security.SuppressUnmanagedCodeSecurity()> _
 Friend Class WindowNative
     'constants
-    Public Const MessageCodeLow As Integer = 178
-    Public Const MessageCodeMid As Integer = 179
-    Public Const MessageCodeHigh As Integer = 180
-    Public Const FlagOne As Integer = 1
-    Public Const FlagTwo As Integer = 2
+    Public Const GetRectMessage As Integer = 178
+    Public Const SetRectMessage As Integer = 179
+    Public Const SetRectNoPaintMessage As Integer = 180
+    Public Const LeftMarginFlag As Integer = 1
+    Public Const RightMarginFlag As Integer = 2
     Public Const LowWordMask As Integer = 65535
-    Public Const MessageCodeBegin As Integer = 211
-    Public Const MessageCodeEnd As Integer = 212
-    Public Const FlagFour As Integer = 4
-    Public Const FlagBit1024 As Integer = 1024
-    Public Const ValueOne As Integer = 1
-    Public Const FlagBit128 As Integer = 128
-    Public Const FlagBit256 As Integer = 256
+    Public Const SetMarginsMessage As Integer = 211
+    Public Const GetMarginsMessage As Integer = 212
+    Public Const RedrawErase As Integer = 4
+    Public Const RedrawFrame As Integer = 1024
+    Public Const RedrawInvalidate As Integer = 1
+    Public Const RedrawAllChildren As Integer = 128
+    Public Const RedrawUpdateNow As Integer = 256
 
     'RedrawWindow-Konstanten
     Public Const RedrawFlags As Integer = 1413
