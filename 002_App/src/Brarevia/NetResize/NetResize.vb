@@ -990,7 +990,7 @@ Namespace Brarevia.NetResize
               If .WindowState = FormWindowState.Minimized Then
                 ' When a form is minimized it loses its normal coordinates,
                 ' so restore it first
-                Dim bResult As Boolean = WindowNative.ShowWindow(.Handle, 9)
+                Dim bResult As Boolean = WindowNative.ShowWindow(.Handle, WindowNative.ShowRestoreCommand)
               End If
 
               ' LayoutRestore ignores the other keys unless it reads this marker back.
