@@ -375,8 +375,8 @@ Partial Friend Class TextBoxAutoResizer
             ret = WindowNative.SendMessage(Me.m_TextBox.Handle, EM_GETMARGINS, IntPtr.Zero, IntPtr.Zero)
             ' EM_GETMARGINS returns the left margin in the low word and the right margin in the
             ' high word.
-            LeftAdjustment = LeftAdjustment + (ret And &HFFFF)
-            RightAdjustment = RightAdjustment + (ret >> 16 And &HFFFF)
+            LeftAdjustment = LeftAdjustment + (ret And WindowNative.LowWordMask)
+            RightAdjustment = RightAdjustment + (ret >> 16 And WindowNative.LowWordMask)
 
             Dim flags As Integer = 0
             mLong = 0
@@ -386,7 +386,7 @@ Partial Friend Class TextBoxAutoResizer
               ' The right margin goes in the high word and the left in the low word. For example,
               ' a visible right-docked 20 px child gives 22, and with a font right margin of 1
               ' that makes 23, so mLong = 23 << 16 plus the left value.
-              mLong = (RightAdjustment << 16) Or (LeftAdjustment And &HFFFF)
+              mLong = (RightAdjustment << 16) Or (LeftAdjustment And WindowNative.LowWordMask)
             Else
               ' With no docked children and zero font margins, margins are reset to font defaults
               ' again instead of being set to zero.
