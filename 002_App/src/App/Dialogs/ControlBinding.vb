@@ -6,9 +6,9 @@ Namespace App.Dialogs
   Friend Class ControlBinding
     Friend Target As Object
     Friend _targetObject As Object
+    Friend _originalLeft As Integer
+    Friend _originalTop As Integer
     Friend _originalWidth As Integer
-    Friend _leftMargin As Integer
-    Friend _rightMargin As Integer
-    Friend _initialHeight As Integer
+    Friend _originalHeight As Integer
   End Class
 End Namespace

@@ -8,13 +8,13 @@ Partial Friend Class TextBoxAutoResizer
   Friend _scaleX As Single
   Friend _scaleY As Single
   Friend _marginScale As Single
-  Friend _initialHeight As Integer
+  Friend _originalHeight As Integer
   Friend _originalSize As Size
-  Friend _originalWidth As Integer
+  Friend _originalLeft As Integer
   Friend _originalLocation As Point
   Friend _bindings As List(Of ControlBinding)
-  Friend _leftMargin As Integer
-  Friend _rightMargin As Integer
+  Friend _originalTop As Integer
+  Friend _originalWidth As Integer
   Friend _isEnabled As Boolean = True
   Friend _isActive As Boolean = True
   Friend _autoResizeText As Boolean = True
@@ -518,16 +518,15 @@ Partial Friend Class TextBoxAutoResizer
   End Sub
 
   ''' <summary>
-  ''' Stores left, top, width and height in _originalWidth, _leftMargin, _rightMargin and
-  ''' _initialHeight, the free client area the children are scaled against, a TabControl's item
-  ''' size and padding, a DataGridView's font sizes, and the bounds of each item of a host that
-  ''' has a Shapes collection.
+  ''' Stores the left, top, width and height, the free client area the children are scaled
+  ''' against, a TabControl's item size and padding, a DataGridView's font sizes, and the bounds of
+  ''' each item of a host that has a Shapes collection.
   ''' </summary>
   Friend Sub TrackControlBounds(ByVal parent As Brarevia.NetResize.NetResize, ByVal control As Control)
-    Me._originalWidth = control.Left
-    Me._leftMargin = control.Top
-    Me._rightMargin = control.Width
-    Me._initialHeight = control.Height
+    Me._originalLeft = control.Left
+    Me._originalTop = control.Top
+    Me._originalWidth = control.Width
+    Me._originalHeight = control.Height
     Me._originalLocation = control.Location
     Me._originalSize = control.Size
     Me._controlBounds = parent.GetFreeClientArea(control, control.ClientRectangle)
@@ -550,10 +549,10 @@ Partial Friend Class TextBoxAutoResizer
         Dim binding As New ControlBinding
         binding.Target = item
         binding._targetObject = item
-        binding._originalWidth = CInt(CallByName(item, ResourceStrings.GetString(240), CallType.Get))
-        binding._leftMargin = CInt(CallByName(item, ResourceStrings.GetString(249), CallType.Get))
-        binding._rightMargin = CInt(CallByName(item, ResourceStrings.GetString(256), CallType.Get))
-        binding._initialHeight = CInt(CallByName(item, ResourceStrings.GetString(267), CallType.Get))
+        binding._originalLeft = CInt(CallByName(item, ResourceStrings.GetString(240), CallType.Get))
+        binding._originalTop = CInt(CallByName(item, ResourceStrings.GetString(249), CallType.Get))
+        binding._originalWidth = CInt(CallByName(item, ResourceStrings.GetString(256), CallType.Get))
+        binding._originalHeight = CInt(CallByName(item, ResourceStrings.GetString(267), CallType.Get))
         Me._bindings.Add(binding)
       Next
     End If

@@ -1522,15 +1522,12 @@ Namespace Brarevia.NetResize
 
           'Start CHECK LOCATION AND SIZE RESIZE ROUTINE
           If ResizeControl Then
-            ' As OriginalControlLocation and OriginalControlSize show, _originalWidth,
-            ' _leftMargin, _rightMargin and _initialHeight hold the stored left, top, width and
-            ' height.
             If oCtrl.Dock = DockStyle.None Then
               'Calculate new location coordinates
-              iLeft = oInfo._originalWidth
-              iTop = oInfo._leftMargin
-              iWidth = oInfo._rightMargin
-              iHeight = oInfo._initialHeight
+              iLeft = oInfo._originalLeft
+              iTop = oInfo._originalTop
+              iWidth = oInfo._originalWidth
+              iHeight = oInfo._originalHeight
               ' Direct children of the form always move on both axes; the two child flags only
               ' freeze nested controls.
               If oCtrl.Parent Is m_ParentForm Then
@@ -1596,10 +1593,10 @@ Namespace Brarevia.NetResize
               For iItem As Integer = 0 To CInt(CallByName(CallByName(oObjHost, ResourceStrings.GetString(96), CallType.Get), ResourceStrings.GetString(109), CallType.Get) - 1)
                 Dim oBinding As ControlBinding = oInfo.FindBinding(CallByName(CallByName(oObjHost, ResourceStrings.GetString(96), CallType.Get), ResourceStrings.GetString(120), CallType.Get, iItem))
                 If Not oBinding Is Nothing Then
-                  iLeft = oBinding._originalWidth
-                  iTop = oBinding._leftMargin
-                  iWidth = oBinding._rightMargin
-                  iHeight = oBinding._initialHeight
+                  iLeft = oBinding._originalLeft
+                  iTop = oBinding._originalTop
+                  iWidth = oBinding._originalWidth
+                  iHeight = oBinding._originalHeight
 
                   ' CInt on a Single rounds half to even, unlike the truncation used for controls
                   ' above: 12.5 becomes 12 and 13.5 becomes 14.
@@ -2661,7 +2658,7 @@ Namespace Brarevia.NetResize
       Get
         Dim oInfo = GetObjectInfo(oControl)
         If oInfo IsNot Nothing Then
-          Return New Point(oInfo._originalWidth, oInfo._leftMargin)
+          Return New Point(oInfo._originalLeft, oInfo._originalTop)
         End If
         Return Point.Empty
       End Get
@@ -2678,7 +2675,7 @@ Namespace Brarevia.NetResize
       Get
         Dim oInfo = GetObjectInfo(oControl)
         If Not oInfo Is Nothing Then
-          Return New Size(oInfo._rightMargin, oInfo._initialHeight)
+          Return New Size(oInfo._originalWidth, oInfo._originalHeight)
         End If
         Return Size.Empty
       End Get
