@@ -5,9 +5,9 @@ Partial Friend Class TextBoxAutoResizer
   Friend _controlBounds As Rectangle
   Friend _textBoxBounds As Rectangle
   Friend _fontSize As Single
-  Friend _scaleX As Single
-  Friend _scaleY As Single
-  Friend _marginScale As Single
+  Friend _columnHeaderFontSize As Single
+  Friend _cellFontSize As Single
+  Friend _rowHeaderFontSize As Single
   Friend _originalHeight As Integer
   Friend _originalSize As Size
   Friend _originalLeft As Integer
@@ -537,9 +537,9 @@ Partial Friend Class TextBoxAutoResizer
       End With
     ElseIf TypeOf control Is DataGridView Then
       With DirectCast(control, DataGridView)
-        Me._scaleY = .DefaultCellStyle.Font.Size
-        Me._scaleX = .ColumnHeadersDefaultCellStyle.Font.Size
-        Me._marginScale = .RowHeadersDefaultCellStyle.Font.Size
+        Me._cellFontSize = .DefaultCellStyle.Font.Size
+        Me._columnHeaderFontSize = .ColumnHeadersDefaultCellStyle.Font.Size
+        Me._rowHeaderFontSize = .RowHeadersDefaultCellStyle.Font.Size
       End With
     End If
     Me._isHostResizing = control.GetType().GetProperty(ResourceStrings.GetString(96)) IsNot Nothing

@@ -1465,9 +1465,9 @@ Namespace Brarevia.NetResize
             ElseIf TypeOf oCtrl Is DataGridView AndAlso _bDataGridViewAutoResize Then
               'DataGridView Autoresize of FONT and Headers
               Dim dgv = CType(oCtrl, DataGridView)
-              ' The cell, column header and row header fonts scale from _scaleY, _scaleX and
-              ' _marginScale respectively, times the font ratio, rounded to two decimals.
-              fontNew = ScaleFont(dgv.DefaultCellStyle.Font, CSng(Math.Round(oInfo._scaleY * sngRatioFont, 2)))
+              ' The cell, column header and row header fonts scale from their recorded sizes times
+              ' the font ratio, rounded to two decimals.
+              fontNew = ScaleFont(dgv.DefaultCellStyle.Font, CSng(Math.Round(oInfo._cellFontSize * sngRatioFont, 2)))
               If Not fontNew Is Nothing Then
                 dgv.DefaultCellStyle.Font = fontNew
                 ' An open editor gets the same font, so the cell being edited matches the rest of
@@ -1477,12 +1477,12 @@ Namespace Brarevia.NetResize
                 End If
               End If
 
-              fontNew = ScaleFont(dgv.ColumnHeadersDefaultCellStyle.Font, CSng(Math.Round(oInfo._scaleX * sngRatioFont, 2)))
+              fontNew = ScaleFont(dgv.ColumnHeadersDefaultCellStyle.Font, CSng(Math.Round(oInfo._columnHeaderFontSize * sngRatioFont, 2)))
               If Not fontNew Is Nothing Then
                 dgv.ColumnHeadersDefaultCellStyle.Font = fontNew
               End If
 
-              fontNew = ScaleFont(dgv.RowHeadersDefaultCellStyle.Font, CSng(Math.Round(oInfo._marginScale * sngRatioFont, 2)))
+              fontNew = ScaleFont(dgv.RowHeadersDefaultCellStyle.Font, CSng(Math.Round(oInfo._rowHeaderFontSize * sngRatioFont, 2)))
               If Not fontNew Is Nothing Then
                 dgv.RowHeadersDefaultCellStyle.Font = fontNew
               End If
