@@ -15,11 +15,11 @@ Partial Friend Class TextBoxAutoResizer
   Friend _bindings As List(Of ControlBinding)
   Friend _originalTop As Integer
   Friend _originalWidth As Integer
-  Friend _isEnabled As Boolean = True
-  Friend _isActive As Boolean = True
-  Friend _autoResizeText As Boolean = True
-  Friend _autoSizeEnabled As Boolean = True
-  Friend _allowWordWrap As Boolean = False
+  Friend _resizeLocation As Boolean = True
+  Friend _resizeSize As Boolean = True
+  Friend _resizeChildren As Boolean = True
+  Friend _resizeFont As Boolean = True
+  Friend _allowMultiline As Boolean = False
   Friend _isHostResizing As Boolean = False
   Friend _suspended As Boolean = False
 
@@ -80,8 +80,8 @@ Partial Friend Class TextBoxAutoResizer
   Private Sub HostControl_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs) Handles HostControl.ControlAdded
     If m_NetResize IsNot Nothing Then
       If Not m_NetResize.IsDisposed Then
-        ' A newly added child is scaled only when this check passes and text auto-resize is on.
-        If WindowNative.IsChildrenResizeAllowed(m_NetResize, Me.HostControl) AndAlso Me._autoResizeText Then
+        ' A newly added child is scaled only when this check passes and ResizeChildren is on.
+        If WindowNative.IsChildrenResizeAllowed(m_NetResize, Me.HostControl) AndAlso Me._resizeChildren Then
           m_NetResize.ResizeAddedControl(e.Control)
         End If
 
@@ -221,10 +221,10 @@ Partial Friend Class TextBoxAutoResizer
             If Me.m_TextBox.ScrollBars = ScrollBars.None Then
               If Not Me.m_TextBox.IsDisposed Then
                 If Not Me.m_TextBox.Disposing Then
-                  ' Without scroll bars or word wrap, a multiline box is being shown as a single
-                  ' line, so a plain Enter is swallowed to keep it to one line. Alt+Enter and
-                  ' Shift+Enter still pass through.
-                  If Not Me._allowWordWrap Then
+                  ' Without scroll bars or multiline text allowed, a multiline box is being shown
+                  ' as a single line, so a plain Enter is swallowed to keep it to one line.
+                  ' Alt+Enter and Shift+Enter still pass through.
+                  If Not Me._allowMultiline Then
                     If Not e.Alt Then
                       If Not e.Shift Then
                         If e.KeyCode = Keys.Enter Then
@@ -305,7 +305,7 @@ Partial Friend Class TextBoxAutoResizer
                   End If
 
                 End If
-                If Me.m_TextBox.Multiline AndAlso Not hasHandle AndAlso Not isVisible AndAlso Not Me._allowWordWrap Then
+                If Me.m_TextBox.Multiline AndAlso Not hasHandle AndAlso Not isVisible AndAlso Not Me._allowMultiline Then
                   If Me.m_TextBox.ScrollBars = ScrollBars.None Then
                     'Set the WordWrap = False so no horizontal scroll bar is added
                     If Me.m_TextBox.WordWrap Then
@@ -417,7 +417,7 @@ Partial Friend Class TextBoxAutoResizer
               End If
             End If
 
-            If Me.m_TextBox.ScrollBars <> ScrollBars.None OrElse Me._allowWordWrap Then
+            If Me.m_TextBox.ScrollBars <> ScrollBars.None OrElse Me._allowMultiline Then
               'If the textbox's multiline property is set to true
               'and its scrollbars are set to anything other than none
               'you have to use EM_SETRECT, not EM_SETRECTNP

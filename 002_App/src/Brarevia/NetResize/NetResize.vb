@@ -370,7 +370,7 @@ Namespace Brarevia.NetResize
     <Category("NetResize"), DefaultValue(True), Description("Gets/Sets if children control can be resized.")> _
     Public Function GetResizeChildren(ByVal oControl As Control) As Boolean
       Dim oInfo = GetObjectInfo(oControl)
-      Return oInfo Is Nothing OrElse oInfo._autoResizeText
+      Return oInfo Is Nothing OrElse oInfo._resizeChildren
     End Function
 
     ''' <summary>
@@ -383,9 +383,9 @@ Namespace Brarevia.NetResize
     Public Function GetResizeControl(ByVal oControl As Control) As Boolean
       Dim oInfo = GetObjectInfo(oControl)
       If oInfo IsNot Nothing Then
-        ' Returns False only when both _isEnabled and _isActive are off. Unregistered controls
-        ' count as resizable.
-        If Not oInfo._isEnabled AndAlso Not oInfo._isActive Then
+        ' Returns False only when both _resizeLocation and _resizeSize are off. Unregistered
+        ' controls count as resizable.
+        If Not oInfo._resizeLocation AndAlso Not oInfo._resizeSize Then
           Return False
         End If
         Return True
@@ -402,7 +402,7 @@ Namespace Brarevia.NetResize
     <Description("Gets/Sets if control font can be resized."), Category("NetResize"), DefaultValue(True)> _
     Public Function GetResizeFont(ByVal oControl As Control) As Boolean
       Dim oInfo = GetObjectInfo(oControl)
-      Return oInfo Is Nothing OrElse oInfo._autoSizeEnabled
+      Return oInfo Is Nothing OrElse oInfo._resizeFont
     End Function
 
     ''' <summary>
@@ -416,7 +416,7 @@ Namespace Brarevia.NetResize
     Public Function GetResizeTextBoxMultiline(ByVal oTextBox As TextBox) As Boolean
       Dim oInfo As TextBoxAutoResizer = GetObjectInfo(oTextBox)
       ' Unregistered text boxes return False, matching DefaultValue(False).
-      Return oInfo IsNot Nothing AndAlso oInfo._allowWordWrap
+      Return oInfo IsNot Nothing AndAlso oInfo._allowMultiline
     End Function
 
     ''' <summary>
@@ -1344,14 +1344,13 @@ Namespace Brarevia.NetResize
         ' else is left where the layout engine puts it.
         If (oInfo IsNot Nothing) AndAlso (oInfo.HostControl Is oCtrl) Then
 
-          Dim RzControlHorz As Boolean = oInfo._isEnabled
-          Dim RzControlVert As Boolean = oInfo._isActive
+          Dim RzControlLocation As Boolean = oInfo._resizeLocation
+          Dim RzControlSize As Boolean = oInfo._resizeSize
 
-          ' The control moves or resizes unless both _isEnabled and _isActive are False. Further
-          ' down, _isEnabled gates the location and _isActive gates the size.
-          Dim ResizeControl As Boolean = (Not (RzControlHorz = False AndAlso RzControlVert = False))
-          ' Font scaling needs _autoSizeEnabled and a stored _fontSize other than 0.
-          Dim ResizeFont As Boolean = (Not (oInfo._autoSizeEnabled = False OrElse oInfo._fontSize = 0.0!))
+          ' The control moves or resizes unless both _resizeLocation and _resizeSize are False.
+          Dim ResizeControl As Boolean = (Not (RzControlLocation = False AndAlso RzControlSize = False))
+          ' Font scaling needs _resizeFont and a stored _fontSize other than 0.
+          Dim ResizeFont As Boolean = (Not (oInfo._resizeFont = False OrElse oInfo._fontSize = 0.0!))
 
           ' These are local copies, so flags set for this child do not leak to its siblings.
           Dim bWidthChild As Boolean = bWidthChanged
@@ -1557,14 +1556,14 @@ Namespace Brarevia.NetResize
               Dim bsSpec As BoundsSpecified = BoundsSpecified.None
 
               ' The move and resize are combined into one SetBounds call carrying only the changed
-              ' parts. Location is applied only when _isEnabled is set, and size only when
-              ' _isActive is set.
+              ' parts. Location is applied only when _resizeLocation is set, and size only when
+              ' _resizeSize is set.
               If oCtrl.Left <> iLeft OrElse oCtrl.Top <> iTop Then
-                If RzControlHorz Then bsSpec = BoundsSpecified.Location
+                If RzControlLocation Then bsSpec = BoundsSpecified.Location
               End If
 
               If oCtrl.Width <> iWidth OrElse oCtrl.Height <> iHeight Then
-                If RzControlVert Then bsSpec = bsSpec Or BoundsSpecified.Size
+                If RzControlSize Then bsSpec = bsSpec Or BoundsSpecified.Size
               End If
 
               ' When nothing differs, SetBounds is skipped, so an unchanged control is not laid
@@ -1679,9 +1678,9 @@ Namespace Brarevia.NetResize
           ' control's new size.
           oCtrl.ResumeLayout()
           If ResizeControl OrElse ResizeFont Then
-            ' Children are visited only when _autoResizeText is set and there is at least one
+            ' Children are visited only when _resizeChildren is set and there is at least one
             ' child.
-            Dim bResizeChildren As Boolean = oInfo._autoResizeText
+            Dim bResizeChildren As Boolean = oInfo._resizeChildren
             If bResizeChildren Then
               bResizeChildren = Not (oCtrl.Controls Is Nothing OrElse oCtrl.Controls.Count <= 0)
             End If
@@ -2089,7 +2088,7 @@ Namespace Brarevia.NetResize
 
     <Description("This method is for internal use only")> _
     Public Sub SetResizeChildren(ByVal oControl As Control, ByVal bResizeChildren As Boolean)
-      AddObjectInfo(oControl)._autoResizeText = bResizeChildren
+      AddObjectInfo(oControl)._resizeChildren = bResizeChildren
     End Sub
 
     <Description("This method is for internal use only")> _
@@ -2097,24 +2096,24 @@ Namespace Brarevia.NetResize
       Dim oInfo As TextBoxAutoResizer = AddObjectInfo(oControl)
       ' One switch sets both the location flag and the size flag. At design time, with a form
       ' attached, it also sets the children and font flags.
-      oInfo._isEnabled = bResize
-      oInfo._isActive = bResize
+      oInfo._resizeLocation = bResize
+      oInfo._resizeSize = bResize
       If m_ParentForm IsNot Nothing Then
         If DesignMode Then
-          oInfo._autoResizeText = bResize
-          oInfo._autoSizeEnabled = bResize
+          oInfo._resizeChildren = bResize
+          oInfo._resizeFont = bResize
         End If
       End If
     End Sub
 
     <Description("This method is for internal use only")> _
     Public Sub SetResizeFont(ByVal oControl As Control, ByVal bResize As Boolean)
-      AddObjectInfo(oControl)._autoSizeEnabled = bResize
+      AddObjectInfo(oControl)._resizeFont = bResize
     End Sub
 
     <Description("This method is for internal use only")> _
     Public Sub SetResizeTextBoxMultiline(ByVal oTextBox As Control, ByVal bAllowMultiline As Boolean)
-      AddObjectInfo(oTextBox)._allowWordWrap = bAllowMultiline
+      AddObjectInfo(oTextBox)._allowMultiline = bAllowMultiline
     End Sub
 
     ''' <summary>
