@@ -2,7 +2,7 @@ Namespace App.Dialogs
 Partial Friend Class TextBoxAutoResizer
 
   Friend WithEvents HostControl As Control
-  Friend _controlBounds As Rectangle
+  Friend _originalClientArea As Rectangle
   Friend _textBoxBounds As Rectangle
   Friend _fontSize As Single
   Friend _columnHeaderFontSize As Single
@@ -20,7 +20,7 @@ Partial Friend Class TextBoxAutoResizer
   Friend _resizeChildren As Boolean = True
   Friend _resizeFont As Boolean = True
   Friend _allowMultiline As Boolean = False
-  Friend _isHostResizing As Boolean = False
+  Friend _hasShapes As Boolean = False
   Friend _suspended As Boolean = False
 
   Private WithEvents m_TextBox As TextBox
@@ -529,7 +529,7 @@ Partial Friend Class TextBoxAutoResizer
     Me._originalHeight = control.Height
     Me._originalLocation = control.Location
     Me._originalSize = control.Size
-    Me._controlBounds = parent.GetFreeClientArea(control, control.ClientRectangle)
+    Me._originalClientArea = parent.GetFreeClientArea(control, control.ClientRectangle)
     If TypeOf control Is TabControl Then
       With DirectCast(control, TabControl)
         Me._originalSize = .ItemSize
@@ -542,8 +542,8 @@ Partial Friend Class TextBoxAutoResizer
         Me._rowHeaderFontSize = .RowHeadersDefaultCellStyle.Font.Size
       End With
     End If
-    Me._isHostResizing = control.GetType().GetProperty(ResourceStrings.GetString(96)) IsNot Nothing
-    If Me._isHostResizing Then
+    Me._hasShapes = control.GetType().GetProperty(ResourceStrings.GetString(96)) IsNot Nothing
+    If Me._hasShapes Then
       Me._bindings = New List(Of ControlBinding)
       For Each item As Object In CType(CallByName(control, ResourceStrings.GetString(96), CallType.Get), IEnumerable)
         Dim binding As New ControlBinding

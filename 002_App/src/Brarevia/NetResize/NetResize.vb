@@ -1396,7 +1396,7 @@ Namespace Brarevia.NetResize
             OrElse oInfo._suspended Then
               ResizeControl = False
             End If
-          ElseIf Not oInfo._isHostResizing Then
+          ElseIf Not oInfo._hasShapes Then
             ResizeControl = False
             Select Case oCtrl.Dock
               Case DockStyle.Fill
@@ -1585,7 +1585,7 @@ Namespace Brarevia.NetResize
                 sngScaledFromDesigner = (100 + sngScaledFromDesigner) / 100
                 ScaleToolStripFonts(oCtrl.Font, CType(oCtrl, ToolStrip).Items, sngScaledFromDesigner)
               End If
-            ElseIf oInfo._isHostResizing Then
+            ElseIf oInfo._hasShapes Then
               ' Items are reached by late binding through resource-named members and are scaled
               ' from the stored values of their bindings.
               Dim oObjHost As Object = oCtrl
@@ -1706,20 +1706,20 @@ Namespace Brarevia.NetResize
               Dim rectCtrlTemp = Me.GetFreeClientArea(oCtrl, oCtrl.ClientRectangle)
 
               ' Each container gets its own ratios: its free client area now over its
-              ' _controlBounds. A stored dimension of 0 gives a ratio of 0.
-              If oInfo._controlBounds.Height <> 0 Then
-                sngRatioY = CSng(rectCtrlTemp.Height / oInfo._controlBounds.Height)
+              ' _originalClientArea. A stored dimension of 0 gives a ratio of 0.
+              If oInfo._originalClientArea.Height <> 0 Then
+                sngRatioY = CSng(rectCtrlTemp.Height / oInfo._originalClientArea.Height)
               Else
                 sngRatioY = 0
               End If
-              If oInfo._controlBounds.Width <> 0 Then
-                sngRatioX = CSng(rectCtrlTemp.Width / oInfo._controlBounds.Width)
+              If oInfo._originalClientArea.Width <> 0 Then
+                sngRatioX = CSng(rectCtrlTemp.Width / oInfo._originalClientArea.Width)
               Else
                 sngRatioX = 0
               End If
               sngRatioFont = System.Math.Min(sngRatioY, sngRatioX)
 
-              ResizeControlBounds(oCtrl, sngRatioY, sngRatioX, sngRatioFont, oInfo._controlBounds, rectCtrlTemp, bWidthChild, bFormWidthChild)
+              ResizeControlBounds(oCtrl, sngRatioY, sngRatioX, sngRatioFont, oInfo._originalClientArea, rectCtrlTemp, bWidthChild, bFormWidthChild)
 
               sngRatioY = sngRatioYCtrlTemp
               sngRatioX = sngRatioXCtrlTemp
