@@ -343,7 +343,7 @@ Partial Friend Class TextBoxAutoResizer
           Const EM_GETMARGINS As Integer = &HD4
           Const EM_GETRECT As Integer = &HB2
           Const EM_SETRECT As Integer = &HB3
-          Dim m_MfmboxHandle As System.IntPtr = Me.m_TextBox.Handle
+          Dim textBoxHandle As System.IntPtr = Me.m_TextBox.Handle
           Dim LeftAdjustment As Integer = 0
           Dim RightAdjustment As Integer = 0
           ' Only visible children docked Left or Right take space. Each side that has any gets 2
@@ -371,7 +371,7 @@ Partial Friend Class TextBoxAutoResizer
             Dim mLong As Integer
             ' Sending EC_USEFONTINFO (&HFFFF) resets both margins to the font defaults first. The
             ' docked widths are then added to those defaults rather than piling up on each call.
-            WindowNative.SendMessage(m_MfmboxHandle, EM_SETMARGINS, New IntPtr(&HFFFF), IntPtr.Zero)
+            WindowNative.SendMessage(textBoxHandle, EM_SETMARGINS, New IntPtr(&HFFFF), IntPtr.Zero)
             ret = WindowNative.SendMessage(Me.m_TextBox.Handle, EM_GETMARGINS, IntPtr.Zero, IntPtr.Zero)
             ' EM_GETMARGINS returns the left margin in the low word and the right margin in the
             ' high word.
@@ -392,7 +392,7 @@ Partial Friend Class TextBoxAutoResizer
               ' again instead of being set to zero.
               flags = &HFFFF
             End If
-            ret = WindowNative.SendMessage(m_MfmboxHandle, EM_SETMARGINS, New IntPtr(flags), New IntPtr(mLong))
+            ret = WindowNative.SendMessage(textBoxHandle, EM_SETMARGINS, New IntPtr(flags), New IntPtr(mLong))
 
           Else
             ' Multiline boxes have no margin message here, so the formatting rectangle is narrowed
@@ -423,13 +423,13 @@ Partial Friend Class TextBoxAutoResizer
               'you have to use EM_SETRECT, not EM_SETRECTNP
               'to set the client area of the textbox.
               Dim mRectangleClass As New WindowNative.NativeRect(mRectangle)
-              WindowNative.SendMessageRef(m_MfmboxHandle, EM_SETRECT, IntPtr.Zero, mRectangleClass)
+              WindowNative.SendMessageRef(textBoxHandle, EM_SETRECT, IntPtr.Zero, mRectangleClass)
 
             Else
               Dim rect As New WindowNative.NativeRect
               Dim mRectangleNoBounds As New WindowNative.NativeRect
               Dim textHeight As Integer
-              WindowNative.SendMessageRef(m_MfmboxHandle, EM_GETRECT, IntPtr.Zero, rect)
+              WindowNative.SendMessageRef(textBoxHandle, EM_GETRECT, IntPtr.Zero, rect)
 
               ' The text line is centred vertically in the client area. Its height is rounded up
               ' to an even number so both halves are equal. For example, with a client height 30
@@ -444,7 +444,7 @@ Partial Friend Class TextBoxAutoResizer
               mRectangleNoBounds.Right = mRectangle.Right - 1
               ' EM_SETRECT is only sent when the computed rectangle differs from the current one.
               If Not rect.HasSameBounds(mRectangleNoBounds) Then
-                WindowNative.SendMessageRef(m_MfmboxHandle, EM_SETRECT, IntPtr.Zero, mRectangleNoBounds)
+                WindowNative.SendMessageRef(textBoxHandle, EM_SETRECT, IntPtr.Zero, mRectangleNoBounds)
               End If
             End If
           End If
