@@ -1,9 +1,9 @@
 Namespace App.Dialogs
     Class OptionSet
-        Public FirstOption As Boolean = True
-        Public SecondOption As Boolean = True
-        Public ThirdOption As Boolean = True
-        Public FourthOption As Boolean = True
+        Public ResizeControlHorz As Boolean = True
+        Public ResizeControlVert As Boolean = True
+        Public ResizeChildren As Boolean = True
+        Public ResizeFont As Boolean = True
 
         ''' <summary>
         ''' Keeps all four options on.
@@ -14,11 +14,11 @@ Namespace App.Dialogs
         ''' <summary>
         ''' Field initializers run before this body, so these arguments replace the True defaults.
         ''' </summary>
-        Public Sub New(ByVal firstValue As Boolean, ByVal secondValue As Boolean, ByVal thirdValue As Boolean, ByVal fourthValue As Boolean)
-            FirstOption = firstValue
-            SecondOption = secondValue
-            ThirdOption = thirdValue
-            FourthOption = fourthValue
+        Public Sub New(ByVal bResizeControlHorz As Boolean, ByVal bResizeControlVert As Boolean, ByVal bResizeChildren As Boolean, ByVal bResizeFont As Boolean)
+            ResizeControlHorz = bResizeControlHorz
+            ResizeControlVert = bResizeControlVert
+            ResizeChildren = bResizeChildren
+            ResizeFont = bResizeFont
         End Sub
     End Class
 End Namespace

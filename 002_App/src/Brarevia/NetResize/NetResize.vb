@@ -3008,27 +3008,27 @@ Namespace Brarevia.NetResize
     End Sub
 
     ''' <summary>
-    ''' FirstOption is horizontal, SecondOption vertical, ThirdOption children and FourthOption
-    ''' font, in the argument order of AddCustomProperty.
+    ''' Each of these reads one option of the settings registered for a type name. A name without
+    ''' settings is allowed.
     ''' </summary>
-    Friend Function IsPropertyResizeAllowed(ByVal sPropertyName As String) As Boolean
+    Friend Function IsPropertyHorzResizeAllowed(ByVal sPropertyName As String) As Boolean
       Dim oSettings = GetCustomPropertySettings(sPropertyName)
-      Return oSettings Is Nothing OrElse oSettings.FirstOption
+      Return oSettings Is Nothing OrElse oSettings.ResizeControlHorz
     End Function
 
-    Friend Function IsPropertyBoundsResizeAllowed(ByVal sPropertyName As String) As Boolean
+    Friend Function IsPropertyVertResizeAllowed(ByVal sPropertyName As String) As Boolean
       Dim oSettings = GetCustomPropertySettings(sPropertyName)
-      Return oSettings Is Nothing OrElse oSettings.SecondOption
+      Return oSettings Is Nothing OrElse oSettings.ResizeControlVert
     End Function
 
     Friend Function IsPropertyFontResizeAllowed(ByVal sPropertyName As String) As Boolean
       Dim oSettings = GetCustomPropertySettings(sPropertyName)
-      Return oSettings Is Nothing OrElse oSettings.FourthOption
+      Return oSettings Is Nothing OrElse oSettings.ResizeFont
     End Function
 
     Friend Function IsPropertyChildrenResizeAllowed(ByVal sPropertyName As String) As Boolean
       Dim oSettings = GetCustomPropertySettings(sPropertyName)
-      Return oSettings Is Nothing OrElse oSettings.ThirdOption
+      Return oSettings Is Nothing OrElse oSettings.ResizeChildren
     End Function
 
     Private Function GetCustomPropertySettings(ByVal sPropertyName As String) As OptionSet
@@ -3058,10 +3058,10 @@ Namespace Brarevia.NetResize
       ' Registering a name again overwrites all four of its options.
       If _dicCustomCtrlProperties.ContainsKey(sPropertyName) Then
         Dim oSettings = _dicCustomCtrlProperties(sPropertyName)
-        oSettings.FirstOption = bResizeControlHorz
-        oSettings.SecondOption = bResizeControlVert
-        oSettings.ThirdOption = bResizeChildren
-        oSettings.FourthOption = bResizeFont
+        oSettings.ResizeControlHorz = bResizeControlHorz
+        oSettings.ResizeControlVert = bResizeControlVert
+        oSettings.ResizeChildren = bResizeChildren
+        oSettings.ResizeFont = bResizeFont
         oSettings = Nothing
       Else
         _dicCustomCtrlProperties.Add(sPropertyName, _
