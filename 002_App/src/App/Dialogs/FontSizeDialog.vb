@@ -101,7 +101,7 @@ Friend Class FontSizeDialog
                 _resizer.FontScalePercent = CurrScale
             End If
 
-            Dim CurrNormSize As Single = _resizer.ClampScaleRatio(NormalPanel.Font.Size, _resizer.CurrentRatioFont)
+            Dim CurrNormSize As Single = _resizer.ScaleFontSize(NormalPanel.Font.Size, _resizer.CurrentRatioFont)
             Dim CurrResize As Font = _resizer.ScaleFont(ResizePanel.Font, CurrNormSize)
             ' A Nothing result keeps the previous preview font.
             If CurrResize IsNot Nothing Then

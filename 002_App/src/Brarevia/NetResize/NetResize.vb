@@ -349,7 +349,7 @@ Namespace Brarevia.NetResize
     ''' <param name="sngRatio">The scaling ratio value</param>
     ''' <returns>Scaled value</returns>
     ''' <remarks></remarks>
-    Friend Function ClampScaleRatio(ByVal sngSourceValue As Single, ByVal sngRatio As Single) As Single
+    Friend Function ScaleFontSize(ByVal sngSourceValue As Single, ByVal sngRatio As Single) As Single
       ' Only growth is damped. With FontScalePercent 50, a ratio of 1.4 becomes 1 + 0.4 × 50 / 100
       ' = 1.2, so a source of 10 gives 12. Ratios of 1 or less pass through unchanged, and the
       ' result is rounded to two decimals.
@@ -1430,7 +1430,7 @@ Namespace Brarevia.NetResize
             sngFontSize = oCtrl.Font.Size
             ' Scaling starts from the stored _fontSize, not the current font, so repeated resizes
             ' never compound: 8 at a ratio of 1.5 always gives 12.
-            sngScale = ClampScaleRatio(oInfo._fontSize, sngRatioFont)
+            sngScale = ScaleFontSize(oInfo._fontSize, sngRatioFont)
             fontNew = ScaleFont(oCtrl.Font, sngScale)
 
             If Not fontNew Is Nothing Then
