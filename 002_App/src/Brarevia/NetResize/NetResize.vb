@@ -54,7 +54,7 @@ Namespace Brarevia.NetResize
     Private _sngDPIFontFactor As Single = 1.0!
     Private _bEnabled As Boolean = True
     Private _dicExcludedCtrl As List(Of Control) = New List(Of Control)
-    Private _dicExcludedChildren As List(Of Control) = New List(Of Control)
+    Private _dicExcludedFont As List(Of Control) = New List(Of Control)
     Private _dicCustomCtrlProperties As Dictionary(Of String, OptionSet) = New Dictionary(Of String, OptionSet)
     ''' <summary>
     ''' Scaled fonts shared between controls and keyed by their attributes. They are disposed only
@@ -1236,9 +1236,9 @@ Namespace Brarevia.NetResize
           _dicExcludedCtrl.Clear()
           _dicExcludedCtrl = Nothing
         End If
-        If _dicExcludedChildren IsNot Nothing Then
-          _dicExcludedChildren.Clear()
-          _dicExcludedChildren = Nothing
+        If _dicExcludedFont IsNot Nothing Then
+          _dicExcludedFont.Clear()
+          _dicExcludedFont = Nothing
         End If
         If _dicCustomCtrlProperties IsNot Nothing Then
           _dicCustomCtrlProperties.Clear()
@@ -1266,9 +1266,9 @@ Namespace Brarevia.NetResize
           _dicExcludedCtrl.Remove(oControl)
         End If
 
-        If _dicExcludedChildren IsNot Nothing Then
-          If _dicExcludedChildren.Contains(oControl) Then
-            Dim removed = _dicExcludedChildren.Remove(oControl)
+        If _dicExcludedFont IsNot Nothing Then
+          If _dicExcludedFont.Contains(oControl) Then
+            Dim removed = _dicExcludedFont.Remove(oControl)
           End If
         End If
       End If
@@ -1412,7 +1412,7 @@ Namespace Brarevia.NetResize
             ResizeFont = False
           ElseIf bFormWidthChild Then
             ResizeFont = False
-          ElseIf _dicExcludedChildren.Contains(oCtrl) Then
+          ElseIf _dicExcludedFont.Contains(oCtrl) Then
             ResizeFont = False
           ElseIf TypeOf oCtrl Is DataGridView Then
             'If DataGrid resize is disabled reset ResizeFont as False
@@ -2333,16 +2333,16 @@ Namespace Brarevia.NetResize
       Get
         ' Returns True only when the control is in both lists.
         Return _dicExcludedCtrl.Contains(oControl) And _
-                _dicExcludedChildren.Contains(oControl)
+                _dicExcludedFont.Contains(oControl)
       End Get
       Set(ByVal value As Boolean)
         ' Only erAll adds the control itself. Descendants are visited when CheckDock allows.
         If value Then
           AddExcludedControl(_dicExcludedCtrl, oControl, Children)
-          AddExcludedControl(_dicExcludedChildren, oControl, Children)
+          AddExcludedControl(_dicExcludedFont, oControl, Children)
         Else
           RemoveCtrl(_dicExcludedCtrl, oControl)
-          RemoveCtrl(_dicExcludedChildren, oControl)
+          RemoveCtrl(_dicExcludedFont, oControl)
         End If
       End Set
     End Property
@@ -2382,13 +2382,13 @@ Namespace Brarevia.NetResize
     <Browsable(False)> _
     Public Property ExcludedResizeFont(ByVal oControl As Control, ByVal Children As ExcludedResizeEnum) As Boolean
       Get
-        Return _dicExcludedChildren.Contains(oControl)
+        Return _dicExcludedFont.Contains(oControl)
       End Get
       Set(ByVal value As Boolean)
         If value Then
-          AddExcludedControl(_dicExcludedChildren, oControl, Children)
+          AddExcludedControl(_dicExcludedFont, oControl, Children)
         Else
-          RemoveCtrl(_dicExcludedChildren, oControl)
+          RemoveCtrl(_dicExcludedFont, oControl)
         End If
       End Set
     End Property
