@@ -2567,7 +2567,7 @@ Namespace Brarevia.NetResize
     ''' <summary>
     ''' Gets an internal value indicating if the Form has been loaded.
     ''' </summary>
-    Friend ReadOnly Property ResizeStartedDone() As Boolean
+    Friend ReadOnly Property FormLoaded() As Boolean
       Get
         Return _bFormLoaded
       End Get
