@@ -714,7 +714,7 @@ Namespace Brarevia.NetResize
     ''' Restores the font scale percent saved for the form, if FontScaleSaveRestore property is True.
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub SetFormRestoreState()
+    Private Sub RestoreFontScalePercent()
       If _bFontScaleSaveRestore AndAlso Not m_ParentForm Is Nothing Then
 
         Dim sAppName = Path.GetFileNameWithoutExtension _
@@ -734,7 +734,7 @@ Namespace Brarevia.NetResize
     ''' Saves application data string for FontScalePercent setting
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub OnBeforeFormClose()
+    Private Sub SaveFontScalePercent()
       If _bFontScaleSaveRestore Then
         If Not m_ParentForm Is Nothing Then
           With m_ParentForm
@@ -1087,7 +1087,7 @@ Namespace Brarevia.NetResize
             Me.LayoutSave()
           End If
           'Save font scale value to registry
-          Me.OnBeforeFormClose()
+          Me.SaveFontScalePercent()
 
           'Fade Out if FormFadeEffect property is True
           If _bFormEffectEnabled Then
@@ -1135,7 +1135,7 @@ Namespace Brarevia.NetResize
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    ''' <remarks>Calls LayoutRestore, SetFormRestoreState and FormFadeIn.</remarks>
+    ''' <remarks>Calls LayoutRestore, RestoreFontScalePercent and FormFadeIn.</remarks>
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles m_ParentForm.Load
       If Not DesignMode Then
         ' This is set first so OnLocationChanged stops tracking before LayoutRestore moves the
@@ -1145,7 +1145,7 @@ Namespace Brarevia.NetResize
           Me.LayoutRestore()
         End If
         'Restores font scale percent value from registry
-        Me.SetFormRestoreState()
+        Me.RestoreFontScalePercent()
         If _bFormEffectEnabled Then
           ' FormFadeIn makes the form visible and blocks until it is fully opaque.
           Me.FormFadeIn()
