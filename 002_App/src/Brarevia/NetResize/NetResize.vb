@@ -455,7 +455,7 @@ Namespace Brarevia.NetResize
     ''' <param name="oControl">The control to check</param>
     ''' <returns>True if the children must be processed</returns>
     ''' <remarks></remarks>
-    Private Function CheckDock(ByVal oControl As Control) As Boolean
+    Private Function ShouldProcessChildren(ByVal oControl As Control) As Boolean
       ' Children are walked only when WindowNative.IsChildrenResizeAllowed returns True for the
       ' control and the control has at least one child. Every recursive add, remove and exclusion
       ' routine depends on this answer.
@@ -679,11 +679,11 @@ Namespace Brarevia.NetResize
     ''' <remarks></remarks>
     Friend Sub ResizeAddedControl(ByVal oControl As Control)
       ' Ignored until ResizeStart has run and both init flags are set. The control is registered
-      ' first, then its children if CheckDock allows.
+      ' first, then its children if ShouldProcessChildren allows.
       If _bCtrlResize AndAlso _bInitializing Then
         If _bInitialized Then
           Dim oInfo As TextBoxAutoResizer = AddObjectInfo(oControl)
-          If CheckDock(oControl) Then
+          If ShouldProcessChildren(oControl) Then
             AddControls(oControl.Controls)
           End If
         End If
@@ -693,7 +693,7 @@ Namespace Brarevia.NetResize
     Friend Sub ForgetControlResize(ByVal oControl As Control)
       If _bCtrlResize Then
         RemoveObjectInfo(oControl)
-        If CheckDock(oControl) Then
+        If ShouldProcessChildren(oControl) Then
           RemoveControls(oControl.Controls)
         End If
       End If
@@ -1282,7 +1282,7 @@ Namespace Brarevia.NetResize
     Private Sub AddControls(ByVal ctrlCollection As Control.ControlCollection)
       For Each oControl As Control In ctrlCollection
         AddObjectInfo(oControl)
-        If CheckDock(oControl) Then
+        If ShouldProcessChildren(oControl) Then
           AddControls(oControl.Controls)
         End If
       Next
@@ -1318,7 +1318,7 @@ Namespace Brarevia.NetResize
     Private Sub RemoveControls(ByVal ctrlCollection As Control.ControlCollection)
       For Each oControl As Control In ctrlCollection
         RemoveObjectInfo(oControl)
-        If CheckDock(oControl) Then
+        If ShouldProcessChildren(oControl) Then
           RemoveControls(oControl.Controls)
         End If
       Next
@@ -1783,7 +1783,7 @@ Namespace Brarevia.NetResize
         End If
       End If
 
-      If CheckDock(oControl) Then
+      If ShouldProcessChildren(oControl) Then
         For Each ctrlChild As Control In oControl.Controls
           Me.AddExcludedControl(dicCtrl, ctrlChild, ExcludedResizeEnum.erAll)
         Next
@@ -1800,7 +1800,7 @@ Namespace Brarevia.NetResize
       If dicCtrl.Contains(oControl) Then
         Dim removed = dicCtrl.Remove(oControl)
       End If
-      If CheckDock(oControl) Then
+      If ShouldProcessChildren(oControl) Then
         For Each ctrlChild As Control In oControl.Controls
           Me.RemoveCtrl(dicCtrl, ctrlChild)
         Next
@@ -2336,7 +2336,8 @@ Namespace Brarevia.NetResize
                 _dicExcludedFont.Contains(oControl)
       End Get
       Set(ByVal value As Boolean)
-        ' Only erAll adds the control itself. Descendants are visited when CheckDock allows.
+        ' Only erAll adds the control itself. Descendants are visited when ShouldProcessChildren
+        ' allows.
         If value Then
           AddExcludedControl(_dicExcludedCtrl, oControl, Children)
           AddExcludedControl(_dicExcludedFont, oControl, Children)
