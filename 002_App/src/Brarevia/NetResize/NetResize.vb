@@ -603,7 +603,7 @@ Namespace Brarevia.NetResize
         newCustProperty.PropertyName = sPropertyName
         ' The font size is stored × 100 as an Integer, keeping two decimals: 8.25 becomes 825. A
         ' property that yields Nothing throws here, and nothing is added.
-        newCustProperty.ScaleValue = CInt(CSng(fontInfo.Size * 100))
+        newCustProperty.ScaleValue = CInt(fontInfo.Size * 100)
         iCount = _arrFontProperties.Length
         ' Each call appends, so the same property registered twice is kept twice.
         ReDim Preserve _arrFontProperties(iCount)
@@ -791,12 +791,12 @@ Namespace Brarevia.NetResize
             ' MDI children center on the outer size of their parent; other forms center on the
             ' primary screen's working area. A 1920 × 1040 area with an 800 × 600 form gives (560,
             ' 220).
-            pnt.Y = CInt(Math.Round(CSng(m_ParentForm.MdiParent.Height / 2.0! - m_ParentForm.Height / 2.0!)))
-            pnt.X = CInt(Math.Round(CSng(m_ParentForm.MdiParent.Width / 2.0! - m_ParentForm.Width / 2.0!)))
+            pnt.Y = CInt(Math.Round(m_ParentForm.MdiParent.Height / 2.0! - m_ParentForm.Height / 2.0!))
+            pnt.X = CInt(Math.Round(m_ParentForm.MdiParent.Width / 2.0! - m_ParentForm.Width / 2.0!))
           Else
             rectScreen = Screen.PrimaryScreen.WorkingArea
-            pnt.Y = CInt(Math.Round(CSng(rectScreen.Height / 2.0! - m_ParentForm.Height / 2.0!)))
-            pnt.X = CInt(Math.Round(CSng(rectScreen.Width / 2.0! - m_ParentForm.Width / 2.0!)))
+            pnt.Y = CInt(Math.Round(rectScreen.Height / 2.0! - m_ParentForm.Height / 2.0!))
+            pnt.X = CInt(Math.Round(rectScreen.Width / 2.0! - m_ParentForm.Width / 2.0!))
           End If
           m_ParentForm.Location = pnt
         End If
@@ -1444,12 +1444,12 @@ Namespace Brarevia.NetResize
             If TypeOf oCtrl Is TabControl Then
               Dim sngRatioWCtrl As Single = Math.Max(sngRatioFont, sngRatioX)
               Dim sngRatioHCtrl As Single = Math.Max(sngRatioFont, sngRatioY)
-              Dim iWidthItem As Integer = CInt(CSng(oInfo._originalSize.Width * sngRatioWCtrl))
-              Dim iHeightItem As Integer = CInt(CSng(oInfo._originalSize.Height * sngRatioHCtrl))
+              Dim iWidthItem As Integer = CInt(oInfo._originalSize.Width * sngRatioWCtrl)
+              Dim iHeightItem As Integer = CInt(oInfo._originalSize.Height * sngRatioHCtrl)
               If iWidthItem < 0 Then iWidthItem = 0
               If iHeightItem < 0 Then iHeightItem = 0
               Dim iXItem As Integer = WindowNative.CeilingToInt(oInfo._originalLocation.X * sngRatioWCtrl)
-              Dim iYItem As Integer = CInt(CSng(oInfo._originalLocation.Y * sngRatioHCtrl))
+              Dim iYItem As Integer = CInt(oInfo._originalLocation.Y * sngRatioHCtrl)
               If iXItem < 0 Then iXItem = 0
               If iYItem < 0 Then iYItem = 0
               Dim ctrlTab = CType(oCtrl, TabControl)
@@ -1600,13 +1600,13 @@ Namespace Brarevia.NetResize
                   ' CInt on a Single rounds half to even, unlike the truncation used for controls
                   ' above: 12.5 becomes 12 and 13.5 becomes 14.
                   If Not bWidthChild Then
-                    iLeft = CInt(CSng(iLeft * sngRatioX))
-                    iWidth = CInt(CSng(iWidth * sngRatioX))
+                    iLeft = CInt(iLeft * sngRatioX)
+                    iWidth = CInt(iWidth * sngRatioX)
                   End If
 
                   If Not bFormWidthChild Then
-                    iTop = CInt(CSng(iTop * sngRatioY))
-                    iHeight = CInt(CSng(iHeight * sngRatioY))
+                    iTop = CInt(iTop * sngRatioY)
+                    iHeight = CInt(iHeight * sngRatioY)
                   End If
 
                   If TypeName(oBinding._targetObject) = ResourceStrings.GetString(201) Then
