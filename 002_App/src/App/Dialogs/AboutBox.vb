@@ -39,7 +39,7 @@ Partial Friend Class AboutBox
             linkProcess = New Process()
             linkProcess.StartInfo.FileName = target
             linkProcess.StartInfo.WindowStyle = ProcessWindowStyle.Maximized
-            Dim started As Boolean = linkProcess.Start()
+            linkProcess.Start()
         Catch ex As Exception
         Finally
             ' Start failures are ignored. Close releases this object's resources without ending

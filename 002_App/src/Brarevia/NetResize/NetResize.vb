@@ -293,7 +293,7 @@ Namespace Brarevia.NetResize
       ' _dicProperty.
       If (TypeOf (extendee) Is Control) Then
         Dim ctrlExtended = DirectCast(extendee, Control)
-        Dim oInfo As TextBoxAutoResizer = AddObjectInfo(ctrlExtended)
+        AddObjectInfo(ctrlExtended)
         Return True
       End If
       Return False
@@ -682,7 +682,7 @@ Namespace Brarevia.NetResize
       ' first, then its children if ShouldProcessChildren allows.
       If _bCtrlResize AndAlso _bInitializing Then
         If _bInitialized Then
-          Dim oInfo As TextBoxAutoResizer = AddObjectInfo(oControl)
+          AddObjectInfo(oControl)
           If ShouldProcessChildren(oControl) Then
             AddControls(oControl.Controls)
           End If
@@ -990,7 +990,7 @@ Namespace Brarevia.NetResize
               If .WindowState = FormWindowState.Minimized Then
                 ' When a form is minimized it loses its normal coordinates,
                 ' so restore it first
-                Dim bResult As Boolean = WindowNative.ShowWindow(.Handle, WindowNative.ShowRestoreCommand)
+                WindowNative.ShowWindow(.Handle, WindowNative.ShowRestoreCommand)
               End If
 
               ' LayoutRestore ignores the other keys unless it reads this marker back.
@@ -1268,7 +1268,7 @@ Namespace Brarevia.NetResize
 
         If _dicExcludedFont IsNot Nothing Then
           If _dicExcludedFont.Contains(oControl) Then
-            Dim removed = _dicExcludedFont.Remove(oControl)
+            _dicExcludedFont.Remove(oControl)
           End If
         End If
       End If
@@ -1798,7 +1798,7 @@ Namespace Brarevia.NetResize
     ''' <remarks></remarks>
     Private Sub RemoveCtrl(ByVal dicCtrl As List(Of Control), ByVal oControl As Control)
       If dicCtrl.Contains(oControl) Then
-        Dim removed = dicCtrl.Remove(oControl)
+        dicCtrl.Remove(oControl)
       End If
       If ShouldProcessChildren(oControl) Then
         For Each ctrlChild As Control In oControl.Controls
@@ -1904,7 +1904,7 @@ Namespace Brarevia.NetResize
               Dim hWndOff As IntPtr = m_ParentForm.Handle
               ' WM_SETREDRAW with 0 stops painting while controls move. It must always be paired
               ' with the enabling call below, or with the one in Finally.
-              Dim iResultOff As Integer = WindowNative.SendMessage(hWndOff, WM_SETREDRAW, IntPtr.Zero, IntPtr.Zero)
+              WindowNative.SendMessage(hWndOff, WM_SETREDRAW, IntPtr.Zero, IntPtr.Zero)
             End If
             If m_ParentForm.Controls IsNot Nothing AndAlso m_ParentForm.Controls.Count > 0 Then
               _bResizing = True
@@ -1920,7 +1920,7 @@ Namespace Brarevia.NetResize
             m_ParentForm.ResumeLayout(False)
             If bRedrawOff Then
               Dim hWndOn As IntPtr = m_ParentForm.Handle
-              Dim iResultOn As Integer = WindowNative.SendMessage(hWndOn, WM_SETREDRAW, New IntPtr(1), IntPtr.Zero)
+              WindowNative.SendMessage(hWndOn, WM_SETREDRAW, New IntPtr(1), IntPtr.Zero)
               WindowNative.ForceRedraw(hWndOn)
             End If
             ' Clearing the flag before the event keeps the Finally block from resuming layout and
@@ -2131,7 +2131,7 @@ Namespace Brarevia.NetResize
           Dim hWnd As IntPtr = oMdiClient.Handle
           WindowNative.SendMessage(hWnd, WM_SETREDRAW, IntPtr.Zero, IntPtr.Zero)
           oForm.Show()
-          Dim iResult As Integer = WindowNative.SendMessage(hWnd, WM_SETREDRAW, New IntPtr(1), IntPtr.Zero)
+          WindowNative.SendMessage(hWnd, WM_SETREDRAW, New IntPtr(1), IntPtr.Zero)
           WindowNative.ForceRedraw(hWnd)
         Else
           oForm.Show()
@@ -2313,7 +2313,7 @@ Namespace Brarevia.NetResize
             Dim hData As IntPtr
             Dim sPropName As String = ResourceStrings.GetString(2329)
             hData = New IntPtr(If(_bEnabled, 1, 0))
-            Dim bResult As Boolean = WindowNative.SetProp(hWnd, sPropName, hData)
+            WindowNative.SetProp(hWnd, sPropName, hData)
           End If
         End If
         Refresh()
@@ -2802,7 +2802,7 @@ Namespace Brarevia.NetResize
             Dim hData As IntPtr
             Dim sPropName As String = ResourceStrings.GetString(2329)
             hData = New IntPtr(If(_bEnabled, 1, 0))
-            Dim bResult As Boolean = WindowNative.SetProp(hWnd, sPropName, hData)
+            WindowNative.SetProp(hWnd, sPropName, hData)
           End If
           If m_ParentForm IsNot Nothing Then
             AddHandler m_ParentForm.Disposed, AddressOf Me.OnSourceControlDisposed
