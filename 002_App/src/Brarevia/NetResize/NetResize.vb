@@ -593,7 +593,6 @@ Namespace Brarevia.NetResize
       Dim iCount As Integer
       Dim fontInfo As Font = Nothing
       Dim newCustProperty As ControlPropertyEntry
-      newCustProperty = New ControlPropertyEntry
       iCount = 0
       Try
         fontInfo = CType(GetCascadedProperty(oControl, sPropertyName), Font)
@@ -627,7 +626,6 @@ Namespace Brarevia.NetResize
 
       Dim iCount As Integer
       Dim newCustProperty As ControlPropertyEntry
-      newCustProperty = New ControlPropertyEntry
       iCount = 0
 
       newCustProperty = New ControlPropertyEntry
@@ -653,7 +651,6 @@ Namespace Brarevia.NetResize
 
       Dim iCount As Integer
       Dim newCustProperty As ControlPropertyEntry
-      newCustProperty = New ControlPropertyEntry
       iCount = 0
 
       newCustProperty = New ControlPropertyEntry
