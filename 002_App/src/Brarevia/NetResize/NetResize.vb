@@ -1324,14 +1324,14 @@ Namespace Brarevia.NetResize
     ''' <summary>
     ''' Walks the direct children of oControl, scaling the location, size and font of each
     ''' registered child, then recurses into containers using ratios of their own. rctOriginal and
-    ''' rctCurrent are the parent's free client areas before and after. When bWidthChanged is True,
-    ''' nested controls keep their horizontal position; when bFormWidthChanged is True, they keep
+    ''' rctCurrent are the parent's free client areas before and after. When bKeepHorizontal is
+    ''' True, nested controls keep their horizontal position; when bKeepVertical is True, they keep
     ''' their vertical position and their font.
     ''' </summary>
     Private Sub ResizeControlBounds(ByVal oControl As Control, ByVal sngRatioY As Single, ByVal sngRatioX As Single, _
                                     ByVal sngRatioFont As Single, _
                                     ByVal rctOriginal As Rectangle, ByVal rctCurrent As Rectangle, _
-                                    ByVal bWidthChanged As Boolean, ByVal bFormWidthChanged As Boolean)
+                                    ByVal bKeepHorizontal As Boolean, ByVal bKeepVertical As Boolean)
 
       For Each oCtrl As Control In oControl.Controls
 
@@ -1350,8 +1350,8 @@ Namespace Brarevia.NetResize
           Dim ResizeFont As Boolean = (Not (oInfo._resizeFont = False OrElse oInfo._fontSize = 0.0!))
 
           ' These are local copies, so flags set for this child do not leak to its siblings.
-          Dim bWidthChild As Boolean = bWidthChanged
-          Dim bFormWidthChild As Boolean = bFormWidthChanged
+          Dim bKeepHorizontalChild As Boolean = bKeepHorizontal
+          Dim bKeepVerticalChild As Boolean = bKeepVertical
 
           Dim fontNew As Font = Nothing
           Dim sngFontSize As Single = 0
@@ -1373,14 +1373,14 @@ Namespace Brarevia.NetResize
               Dim iCol As Integer = tlpParent.GetColumn(oCtrl)
               If iCol > -1 Then
                 If tlpParent.ColumnStyles.Item(iCol).SizeType <> SizeType.Percent Then
-                  bWidthChild = True
+                  bKeepHorizontalChild = True
                 End If
               End If
 
               Dim iRow As Integer = tlpParent.GetRow(oCtrl)
               If iRow > -1 Then
                 If tlpParent.RowStyles.Item(iRow).SizeType <> SizeType.Percent Then
-                  bFormWidthChild = True
+                  bKeepVerticalChild = True
                 End If
               End If
             End If
@@ -1398,16 +1398,16 @@ Namespace Brarevia.NetResize
             Select Case oCtrl.Dock
               Case DockStyle.Fill
               Case DockStyle.Top, DockStyle.Bottom
-                bFormWidthChild = True
+                bKeepVerticalChild = True
               Case DockStyle.Left, DockStyle.Right
-                bWidthChild = True
+                bKeepHorizontalChild = True
             End Select
           End If
 
           'If font resize is disabled reset ResizeFont as False
           If Not _bResizeFont Then
             ResizeFont = False
-          ElseIf bFormWidthChild Then
+          ElseIf bKeepVerticalChild Then
             ResizeFont = False
           ElseIf _dicExcludedFont.Contains(oCtrl) Then
             ResizeFont = False
@@ -1533,10 +1533,10 @@ Namespace Brarevia.NetResize
                 iLeft = ConvertToIntValue((iLeft - rctOriginal.Left) * sngRatioX + rctCurrent.Left)
                 iTop = ConvertToIntValue((iTop - rctOriginal.Top) * sngRatioY + rctCurrent.Top)
               Else
-                If Not bWidthChild Then
+                If Not bKeepHorizontalChild Then
                   iLeft = ConvertToIntValue((iLeft - rctOriginal.Left) * sngRatioX + rctCurrent.Left)
                 End If
-                If Not bFormWidthChild Then
+                If Not bKeepVerticalChild Then
                   iTop = ConvertToIntValue((iTop - rctOriginal.Top) * sngRatioY + rctCurrent.Top)
                 End If
               End If
@@ -1596,12 +1596,12 @@ Namespace Brarevia.NetResize
 
                   ' CInt on a Single rounds half to even, unlike the truncation used for controls
                   ' above: 12.5 becomes 12 and 13.5 becomes 14.
-                  If Not bWidthChild Then
+                  If Not bKeepHorizontalChild Then
                     iLeft = CInt(iLeft * sngRatioX)
                     iWidth = CInt(iWidth * sngRatioX)
                   End If
 
-                  If Not bFormWidthChild Then
+                  If Not bKeepVerticalChild Then
                     iTop = CInt(iTop * sngRatioY)
                     iHeight = CInt(iHeight * sngRatioY)
                   End If
@@ -1648,7 +1648,7 @@ Namespace Brarevia.NetResize
                 SetCascadedPropertyObject(_arrFontProperties(iFont).Target, _arrFontProperties(iFont).PropertyName, ScaleFont(fontNew, sngScale))
               End If
             Next
-            If Not bFormWidthChild Then
+            If Not bKeepVerticalChild Then
               For iProp As Integer = 0 To _arrHeightProperties.Length - 1
                 If _arrHeightProperties(iProp).ScaleValue <> 0 Then
                   iHeight = _arrHeightProperties(iProp).ScaleValue
@@ -1658,7 +1658,7 @@ Namespace Brarevia.NetResize
                 End If
               Next
             End If
-            If Not bWidthChild Then
+            If Not bKeepHorizontalChild Then
               For iProp As Integer = 0 To _arrWidthProperties.Length - 1
                 If _arrWidthProperties(iProp).ScaleValue <> 0 Then
                   iWidth = _arrWidthProperties(iProp).ScaleValue
@@ -1716,7 +1716,7 @@ Namespace Brarevia.NetResize
               End If
               sngRatioFont = System.Math.Min(sngRatioY, sngRatioX)
 
-              ResizeControlBounds(oCtrl, sngRatioY, sngRatioX, sngRatioFont, oInfo._originalClientArea, rectCtrlTemp, bWidthChild, bFormWidthChild)
+              ResizeControlBounds(oCtrl, sngRatioY, sngRatioX, sngRatioFont, oInfo._originalClientArea, rectCtrlTemp, bKeepHorizontalChild, bKeepVerticalChild)
 
               sngRatioY = sngRatioYCtrlTemp
               sngRatioX = sngRatioXCtrlTemp
