@@ -181,7 +181,7 @@ Namespace Brarevia.NetResize
       ' EndInit sequence is repeated with a forced resize.
       Me._bInitializing = True
       Me._bInitialized = True
-      Me.ScaleDPIFonts()
+      Me.CalculateDPIFontFactor()
       Me.ResizeStart(True)
       Me.Resize(True)
     End Sub
@@ -700,7 +700,7 @@ Namespace Brarevia.NetResize
       ' Order matters. The DPI factor must exist before any font is scaled, and ResizeStart must
       ' capture the original state and register controls before Resize reads them.
       _bInitialized = True
-      Me.ScaleDPIFonts()
+      Me.CalculateDPIFontFactor()
       Me.ResizeStart(True)
       Me.Resize(False)
     End Sub
@@ -1752,7 +1752,7 @@ Namespace Brarevia.NetResize
     ''' Calculates the DPI scale factor for fonts
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub ScaleDPIFonts()
+    Private Sub CalculateDPIFontFactor()
       ' The factor is design DPI over current DPI: designed at 96 and shown at 120 gives 0.8. A
       ' reading of 0 falls back to the design value, which gives a factor of 1.
       Dim iNewDPI As Integer = WindowNative.GetScreenDpi()
@@ -2274,7 +2274,7 @@ Namespace Brarevia.NetResize
         If value = _iDPIDesignValue Then Exit Property
         _iDPIDesignValue = value
         ' The factor is recomputed before the forced resize that uses it.
-        ScaleDPIFonts()
+        CalculateDPIFontFactor()
         Me.Resize(True)
       End Set
     End Property
